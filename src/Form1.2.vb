@@ -309,6 +309,16 @@ Partial Public Class Form1
 
         FileClose(file7)
     End Sub
+    ''' <summary>
+    ''' hrmnsec.txt is written from hrsminsecsListBox, as savtimlst writes Time.txt.
+    ''' </summary>
+    Public Sub savhrminsec()
+        If linksListBox.Items.Count = 0 Then
+            Exit Sub
+        End If
+
+        File.WriteAllLines("hrmnsec.txt", (From hms In hrsminsecsListBox.Items Select CStr(hms)).ToArray)
+    End Sub
     Private Sub Prevwsellnk(ByVal e As Object, ByVal o As System.EventArgs)
         If linksListBox.SelectedIndex = -1 Then
             MsgBox("Link not selected", MsgBoxStyle.Exclamation)

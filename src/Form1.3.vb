@@ -22,7 +22,7 @@ Partial Public Class Form1
         'name the file
         Dim MyFile As String
         MyFile = "http://www.ixravosoftware.com/ChristmasLinkPlayer.html"
-        Process.Start(MyFile)
+        openpage(MyFile)
 
     End Sub
     Private Sub AboutMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -25,10 +25,25 @@ Partial Public Class Form1
 
 #Region "getWindowDetailsThings"
     Private Shared Function EnumerateChildWindows(ByVal hwnd As IntPtr, ByVal _
-                                         childWindowFilter As EnumChildProc, ByVal param As Integer) As Boolean
-        Dim bResult As Boolean
+                                         childWindowFilter As EnumWindowsCallback, ByVal param As Integer) As Boolean
+        Dim bResult As Boolean = EnumChildWindows(hwnd, childWindowFilter, param)
         Return bResult
     End Function
+
+    ' Puts the titles of hwnd's child windows into ListBox1
+    Private Sub EnumWindowProc(ByVal hwnd As IntPtr)
+        EnumerateChildWindows(hwnd, AddressOf AppChildFilter, 0)
+    End Sub
+
+    ' Constant Values For The API Calls
+    Private Declare Function EnumChildWindows Lib "user32" (ByVal hWndParent As IntPtr, ByVal lpEnumFunc As EnumWindowsCallback, ByVal lParam As Integer) As Boolean
+    Private Declare Function GetWindowTextLength Lib "user32" (ByVal hWnd As IntPtr) As Integer
+    Private Declare Function GetWindowText Lib "user32" (ByVal hWnd As IntPtr, ByVal lpString As String, ByVal cch As Integer) As Integer
+    Private Declare Function GetForegroundWindow Lib "user32" () As IntPtr
+    Private Declare Function GetDesktopWindow Lib "user32" () As IntPtr
+    Private Declare Function SendMessage Lib "user32" (ByVal hWnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
+    Private Declare Function SetCursorPos Lib "user32" (ByVal X As Integer, ByVal Y As Integer) As Boolean
+    Private Declare Sub mouse_event Lib "user32" (ByVal dwFlags As Integer, ByVal dx As Integer, ByVal dy As Integer, ByVal cButtons As Integer, ByVal dwExtraInfo As IntPtr)
 
     ' find the parent form for the current application's exe file
     Private Sub FindParentForm(ByVal hWnd As IntPtr)
@@ -93,6 +108,14 @@ Partial Public Class Form1
         If val = "" Then Exit Sub
         If val = "0" Then Exit Sub
     End Sub
+    ' Opens a page in the desktop's browser; on Unix that is xdg-open
+    Public Shared Sub openpage(ByVal url As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", url)
+        Else
+            Process.Start(url)
+        End If
+    End Sub
     Public Sub wndwtest()
         Dim strtpth As String = System.Windows.Forms.Application.StartupPath.ToString
 
@@ -103,6 +126,8 @@ Partial Public Class Form1
         End If
     End Sub
     Public Sub stprrmissions()
+        ' Folder permissions are Windows ACLs; a platform without them has nothing to set
+        If Environment.OSVersion.Platform = PlatformID.Unix Then Exit Sub
         Dim dirpath As String = "C:\Program Files\Christmas Link Player"
         If wnvrsn.Text.ToString = "64".ToString Then
             dirpath = "C:\Program Files (x86)\Christmas Link Player"
@@ -117,7 +142,7 @@ Partial Public Class Form1
 
     End Sub
     Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        System.Diagnostics.Process.Start("https://www.amazon.com/b?_encoding=UTF8&tag=YOUR-AFFILIATE-TAG&linkCode=ur2&linkId=YOUR-LINK-ID&camp=1789&creative=9325&node=172282")
+        openpage("https://www.amazon.com/b?_encoding=UTF8&tag=YOUR-AFFILIATE-TAG&linkCode=ur2&linkId=YOUR-LINK-ID&camp=1789&creative=9325&node=172282")
 
         Call wndwtest()
         Call stprrmissions()
@@ -190,7 +215,7 @@ Partial Public Class Form1
             Response = MsgBox(msg, Style, ttle)
             If Response = MsgBoxResult.No Then
                 ' User chose No.
-                System.Diagnostics.Process.Start(sFilePath).ToString()
+                openpage(sFilePath)
             End If
             MsgBox("Christmas Link Player will terminate in 10 minutes after starting when Christmas Link Player is unregistered.")
             Exit Sub
@@ -569,7 +594,7 @@ L0:
 
 
         End If
-        If Tagmatch1 = 620 And paidBox.CheckState = CheckState.Unchecked Then System.Diagnostics.Process.Start(lnk2).ToString()
+        If Tagmatch1 = 620 And paidBox.CheckState = CheckState.Unchecked Then openpage(lnk2)
         If Tagmatch1 >= 630 And paidBox.CheckState = CheckState.Unchecked Then
             End
         End If

@@ -1,0 +1,87 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' What the tests share: a data folder prepared by the start setup (prepare.sh), the main window
+''' made as the program makes it (Form1's default instance, shown), and message boxes closed by
+''' the test itself.
+''' </summary>
+Module Harness
+    Public ReadOnly Root As String = FindRoot()
+
+    Private Function FindRoot() As String
+        Dim dir = AppDomain.CurrentDomain.BaseDirectory
+        While Not File.Exists(Path.Combine(dir, "prepare.sh"))
+            dir = Path.GetDirectoryName(dir.TrimEnd("/"c))
+        End While
+        Return dir
+    End Function
+
+    ''' <summary>Prepares a new data folder holding the given rows and makes it the working folder.</summary>
+    Public Function Prepare(ParamArray rows()() As String) As String
+        Dim dir = Path.Combine(Path.GetTempPath(), "clp-" & Guid.NewGuid().ToString("N"))
+        Dim setup = Diagnostics.Process.Start("bash", """" & Path.Combine(Root, "prepare.sh") & """ """ & dir & """")
+        setup.WaitForExit()
+        Dim names = {"Links.txt", "Descs.txt", "Secs.txt", "Time.txt", "hrmnsec.txt"}
+        For i = 0 To names.Length - 1
+            Dim column = i
+            File.WriteAllLines(Path.Combine(dir, names(i)), rows.Select(Function(r) r(column)))
+        Next
+        Environment.CurrentDirectory = dir
+        Environment.SetEnvironmentVariable("PATH", Path.Combine(Root, "stubs") & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Return dir
+    End Function
+
+    ''' <summary>Shows the main window as the program starts it, in a prepared folder.</summary>
+    Public Function StartMain(ParamArray rows()() As String) As Form1
+        Prepare(rows)
+        Dim main = Global.Christmas_Link_Player.My.MyProject.Forms.Form1
+        main.Show()
+        Pump(100)
+        Return main
+    End Function
+
+    ''' <summary>Closes every window and drops the default instance, so the next test starts anew.</summary>
+    Public Sub Finish()
+        For Each f In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
+        Global.Christmas_Link_Player.My.MyProject.Forms.Form1 = Nothing
+    End Sub
+
+    Public Sub Pump(ms As Integer)
+        Dim until = DateTime.Now.AddMilliseconds(ms)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop While DateTime.Now < until
+    End Sub
+
+    ''' <summary>
+    ''' Runs action, answering each message box it raises with the next of answers ("Yes", "No",
+    ''' "Ok"; "Ok" once they run out), and returns the boxes' texts in order.
+    ''' </summary>
+    Public Function Boxes(action As Action, ParamArray answers() As String) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim closer As New Timer With {.Interval = 50}
+        AddHandler closer.Tick,
+            Sub()
+                Dim box = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso f.Visible)
+                If box Is Nothing Then Return
+                Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+                seen.Add(CStr(box.GetType().GetField("msgbox_text", flags).GetValue(box)))
+                Dim answer = If(seen.Count <= answers.Length, answers(seen.Count - 1), "Ok")
+                box.GetType().GetMethod(answer & "Click", flags).Invoke(box, {box, EventArgs.Empty})
+            End Sub
+        closer.Start()
+        Try
+            action()
+        Finally
+            closer.Dispose()
+        End Try
+        Return seen
+    End Function
+
+    Public Function Lines(name As String) As String()
+        Return If(File.Exists(name), File.ReadAllLines(name), New String() {})
+    End Function
+End Module
