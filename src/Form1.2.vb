@@ -143,7 +143,7 @@ Partial Public Class Form1
     ''' All six list boxes hold one row per link at the same index. Removal must hit every box at
     ''' one index to keep them aligned.
     ''' </summary>
-    Private Sub Removeselddipe(ByVal e As Object, ByVal o As System.EventArgs) Handles RamvSelectedToolStripMenuItem.Click
+    Private Sub Removeselddipe(ByVal e As Object, ByVal o As System.EventArgs) Handles RamvSelectedToolStripMenuItem.Click, RamovSlectedToolStripMenuItem.Click, RmoveSelectedToolStripMenuItem.Click
         If paidBox.CheckState = CheckState.Unchecked Then
             Dim prmt As String
             Dim hdr As String
@@ -373,7 +373,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub AddLink(ByVal e As Object, ByVal o As System.EventArgs) Handles AddLiToolStripMenuItem.Click
+    Private Sub AddLink(ByVal e As Object, ByVal o As System.EventArgs) Handles AddLiToolStripMenuItem.Click, adlnkmowseMenu.Click
         Dim frmitem As FormCollection = Application.OpenForms()
         Dim fr As Form
         For Each fr In frmitem
@@ -603,6 +603,52 @@ Partial Public Class Form1
         frmedtsec.Show()
         frmedtsec.TextBox1.Text = secsListBox.Items(indxin)
     End Sub
+    Private Sub edittim(ByVal e As Object, ByVal o As System.EventArgs) Handles edttimMenuItem.Click
+        If dechrsListBox.SelectedIndex = -1 Then
+            MsgBox("Time not selected!", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
+        Dim frmedttim = New edttim()
+        frmedttim.nmbrBox.Text = dechrsListBox.SelectedIndex.ToString
+        frmedttim.Show()
+    End Sub
+    Private Sub edithrminsec(ByVal e As Object, ByVal o As System.EventArgs) Handles ToolStripMenuItem6.Click
+        If hrsminsecsListBox.SelectedIndex = -1 Then
+            MsgBox("Total time not selected!", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
+        Dim frmedthms = New edthrsminsecs()
+        frmedthms.nmbrBox.Text = hrsminsecsListBox.SelectedIndex.ToString
+        frmedthms.Show()
+    End Sub
+    ''' <summary>
+    ''' Enter selects the first description holding the typed text, and through Sleelec its row in
+    ''' every list.
+    ''' </summary>
+    Private Sub finddesc(ByVal e As Object, ByVal o As KeyEventArgs) Handles FnToolStripMenuItem.KeyUp
+        If o.KeyCode <> Keys.Enter Then Exit Sub
+        For indx = 0 To descListBox.Items.Count - 1
+            If descListBox.Items(indx).ToString.Contains(FnToolStripMenuItem.Text) Then
+                linksListBox.SelectedIndex = indx
+                Exit Sub
+            End If
+        Next
+        MsgBox("Description not found", MsgBoxStyle.Exclamation)
+    End Sub
+    Private Sub newfind(ByVal e As Object, ByVal o As System.EventArgs) Handles FnToolStripMenuItem.Click
+        FnToolStripMenuItem.Text = ""
+    End Sub
+    ''' <summary>
+    ''' Puts the lists back where the window opens with them, undoing Full and Section. The
+    ''' designer gives all six the same top and height.
+    ''' </summary>
+    Private Sub firstShow(ByVal e As Object, ByVal o As System.EventArgs) Handles FrstMenuItem.Click
+        For Each lst In {cntListBox, linksListBox, descListBox, hrsminsecsListBox, dechrsListBox, secsListBox}
+            lst.Top = frsttop
+            lst.Height = frstheight
+        Next
+    End Sub
+    Private frsttop, frstheight As Integer
     ''' <summary>
     ''' Same removal flow as the other remove handler. The licence prompt, alignment and
     ''' save-before-clear rules apply equally.
@@ -727,11 +773,12 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Clicking the count column selects the matching link, which through Sleelec selects that row
-    ''' in every list.
+    ''' Choosing a row in any other column selects the matching link, which through Sleelec selects
+    ''' that row in every list.
     ''' </summary>
-    Private Sub linkyselcindx(ByVal e As Object, ByVal o As System.EventArgs) Handles cntListBox.SelectedIndexChanged
-        linksListBox.SelectedIndex = cntListBox.SelectedIndex
+    Private Sub linkyselcindx(ByVal e As Object, ByVal o As System.EventArgs) Handles cntListBox.SelectedIndexChanged,
+        dechrsListBox.SelectedIndexChanged, dechrsListBox.TextChanged, descListBox.SelectedIndexChanged, hrsminsecsListBox.SelectedIndexChanged, secsListBox.SelectedIndexChanged
+        linksListBox.SelectedIndex = CType(e, ListBox).SelectedIndex
 
     End Sub
 

@@ -148,6 +148,8 @@ Partial Public Class Form1
         Call stprrmissions()
         Me.descripContextMenuStrip.Visible = False
         Me.linksContextMenuStrip.Visible = False
+        frsttop = linksListBox.Top
+        frstheight = linksListBox.Height
         Call populatlnkslist()
         System.Threading.Thread.Sleep(400)
 
@@ -341,7 +343,7 @@ L0:
         End While
         strmrd.Close()
     End Sub
-    Public Sub timload()
+    Public Sub timload() Handles minitButton.Click
         Dim PthFile As String = "C:\Program Files\Christmas Link Player\".ToString
         If wnvrsn.Text.ToString = "64".ToString Then
             PthFile = "C:\Program Files (x86)\Christmas Link Player\".ToString
@@ -459,7 +461,7 @@ L0:
             strmrd.Close()
         End If
     End Sub
-    Public Sub lodehours()
+    Public Sub lodehours() Handles hrsButton.Click
 
         Dim hpth As String = "C:\Program Files\Christmas Link Player\".ToString
         If wnvrsn.Text.ToString = "64".ToString Then
