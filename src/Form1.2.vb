@@ -319,7 +319,7 @@ Partial Public Class Form1
 
         File.WriteAllLines("hrmnsec.txt", (From hms In hrsminsecsListBox.Items Select CStr(hms)).ToArray)
     End Sub
-    Private Sub Prevwsellnk(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub Prevwsellnk(ByVal e As Object, ByVal o As System.EventArgs) Handles IEshllMenuItem.Click
         If linksListBox.SelectedIndex = -1 Then
             MsgBox("Link not selected", MsgBoxStyle.Exclamation)
             Exit Sub
@@ -347,7 +347,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub PreviewItem(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub PreviewItem(ByVal e As Object, ByVal o As System.EventArgs) Handles IEViewToolStripMenuItem.Click
         If linksListBox.SelectedIndex = -1 Then
             MsgBox("Link not selected", MsgBoxStyle.Exclamation)
             Exit Sub
@@ -439,7 +439,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub playselectedinoppnewfird(ByVal e As Object, ByVal o As System.EventArgs) Handles PreviewToolStripMenuItem1.Click
+    Private Sub playselectedinoppnewfird(ByVal e As Object, ByVal o As System.EventArgs) Handles PreviewToolStripMenuItem1.Click, PlayToolStripMenuItem.Click, PlaymseMenuItem.Click, FirefoxViewToolStripMenuItem.Click
         ' wnvrsn must be "32" or "64". Any other value skips the Firefox check here, and no
         ' browser is launched below.
         If wnvrsn.Text = "32".ToString Then

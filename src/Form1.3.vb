@@ -25,7 +25,13 @@ Partial Public Class Form1
         openpage(MyFile)
 
     End Sub
-    Private Sub AboutMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AboutMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles abowtMenuItem1.Click
+        Dim ab As New AboutBox1
+        ab.Show()
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
     End Sub
 #End Region
     Private Sub reeplayCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles reeplayCheckBox.CheckedChanged
@@ -192,7 +198,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub FindFirefoxWindow()
+    Private Sub FindFirefoxWindow() Handles Button1.Click
         Dim mySession As Process()
         mySession = Process.GetProcesses()
         Dim myProc As Process
@@ -354,7 +360,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub rplyCombobox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rplyCombobox.Click
+    Private Sub rplyCombobox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rplyCombobox.SelectedIndexChanged
         If rplyCombobox.Text = CStr("On").ToString Then
             reeplayCheckBox.CheckState = CheckState.Checked
         ElseIf rplyCombobox.Text = CStr("Off").ToString Then

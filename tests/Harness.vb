@@ -28,6 +28,10 @@ Module Harness
         Next
         Environment.CurrentDirectory = dir
         Environment.SetEnvironmentVariable("PATH", Path.Combine(Root, "stubs") & ":" & Environment.GetEnvironmentVariable("PATH"))
+        ' Web requests to other hosts than this machine go to a closed local port, so the licence
+        ' lookup is refused here
+        Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:9")
+        Environment.SetEnvironmentVariable("no_proxy", "127.0.0.1")
         Return dir
     End Function
 
@@ -81,7 +85,15 @@ Module Harness
         Return seen
     End Function
 
-    Public Function Lines(name As String) As String()
+    ''' <summary>
+    ''' A file's lines. The stand-ins write their logs on their own time, so this waits up to 5 s
+    ''' for at least count lines.
+    ''' </summary>
+    Public Function Lines(name As String, Optional count As Integer = 0) As String()
+        Dim until = DateTime.Now.AddSeconds(5)
+        While (Not File.Exists(name) OrElse File.ReadAllLines(name).Length < count) AndAlso DateTime.Now < until
+            Threading.Thread.Sleep(50)
+        End While
         Return If(File.Exists(name), File.ReadAllLines(name), New String() {})
     End Function
 End Module

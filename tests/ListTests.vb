@@ -28,14 +28,14 @@ Public Class ListTests
         Next
         Assert.Empty(Application.OpenForms.OfType(Of adlink)())
         Assert.Equal(2, main.linksListBox.Items.Count)
-        Assert.Equal(Enumerable.Repeat(OrderPage, 6), Lines("browser.log").Skip(1))
+        Assert.Equal(Enumerable.Repeat(OrderPage, 6), Lines("browser.log", 7).Skip(1))
 
         Clipboard.Clear()
         Assert.Equal({question}, Boxes(AddressOf main.CopyMenuItem.PerformClick, "Yes"))
         Assert.False(Clipboard.ContainsText())
         Assert.Equal({question}, Boxes(AddressOf main.CopyMenuItem.PerformClick, "No"))
         Assert.Equal(First(0), Clipboard.GetText())
-        Assert.Equal(OrderPage, Lines("browser.log").Last())
+        Assert.Equal({OrderPage, OrderPage}, Lines("browser.log", 8).Skip(6))
     End Sub
 
     <Fact>

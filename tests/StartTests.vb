@@ -18,7 +18,7 @@ Public Class StartTests
         Assert.Equal({First(3), Second(3)}, main.dechrsListBox.Items.Cast(Of String))
         Assert.Equal({First(4), Second(4)}, main.hrsminsecsListBox.Items.Cast(Of String))
         Assert.Equal(0, main.linksListBox.SelectedIndex)
-        Assert.Equal({"https://www.amazon.com/b?_encoding=UTF8&tag=YOUR-AFFILIATE-TAG&linkCode=ur2&linkId=YOUR-LINK-ID&camp=1789&creative=9325&node=172282"}, Lines("browser.log"))
+        Assert.Equal({"https://www.amazon.com/b?_encoding=UTF8&tag=YOUR-AFFILIATE-TAG&linkCode=ur2&linkId=YOUR-LINK-ID&camp=1789&creative=9325&node=172282"}, Lines("browser.log", 1))
     End Sub
 
     <Fact>
