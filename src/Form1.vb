@@ -35,7 +35,7 @@ Partial Public Class Form1
         EnumerateChildWindows(hwnd, AddressOf AppChildFilter, 0)
     End Sub
 
-    ' Constant Values For The API Calls
+    ' The user32 functions that the window calls
     Private Declare Function EnumChildWindows Lib "user32" (ByVal hWndParent As IntPtr, ByVal lpEnumFunc As EnumWindowsCallback, ByVal lParam As Integer) As Boolean
     Private Declare Function GetWindowTextLength Lib "user32" (ByVal hWnd As IntPtr) As Integer
     Private Declare Function GetWindowText Lib "user32" (ByVal hWnd As IntPtr, ByVal lpString As String, ByVal cch As Integer) As Integer

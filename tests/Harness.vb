@@ -8,6 +8,12 @@
 Module Harness
     Public ReadOnly Root As String = FindRoot()
 
+    ' Rows of the five files: link, description, seconds, time, hours/minutes/seconds
+    Public ReadOnly First As String() = {"https://www.youtube.com/watch?v=aaa", "First song", "3", "0.05 mins", "3 secs"}
+    Public ReadOnly Second As String() = {"https://www.youtube.com/watch?v=bbb", "Second song", "4", "0.07 mins", "4 secs"}
+    Public ReadOnly Third As String() = {"https://www.youtube.com/watch?v=ccc", "Third song", "5", "0.08 mins", "5 secs"}
+    Public ReadOnly Invalid As String() = {"www.youtube.com/watch?v=ccc", "Third song", "5", "0.08 mins", "5 secs"}
+
     Private Function FindRoot() As String
         Dim dir = AppDomain.CurrentDomain.BaseDirectory
         While Not File.Exists(Path.Combine(dir, "prepare.sh"))
@@ -51,6 +57,11 @@ Module Harness
         Next
         Global.Christmas_Link_Player.My.MyProject.Forms.Form1 = Nothing
     End Sub
+
+    ''' <summary>The one open window of type T.</summary>
+    Public Function Only(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T)().Single()
+    End Function
 
     Public Sub Pump(ms As Integer)
         Dim until = DateTime.Now.AddMilliseconds(ms)

@@ -1,9 +1,6 @@
 Public Class ListTests
     Implements IDisposable
 
-    Private Shared ReadOnly First As String() = {"https://www.youtube.com/watch?v=aaa", "First song", "3", "0.05 mins", "3 secs"}
-    Private Shared ReadOnly Second As String() = {"https://www.youtube.com/watch?v=bbb", "Second song", "4", "0.07 mins", "4 secs"}
-    Private Shared ReadOnly Third As String() = {"https://www.youtube.com/watch?v=ccc", "Third song", "5", "0.08 mins", "5 secs"}
     Private Const OrderPage As String = "http://www.ixravosoftware.com/ChristmasLinkPlayer.html"
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -12,10 +9,6 @@ Public Class ListTests
 
     Private Shared Function Columns(main As Form1) As ListBox()
         Return {main.cntListBox, main.linksListBox, main.descListBox, main.hrsminsecsListBox, main.dechrsListBox, main.secsListBox}
-    End Function
-
-    Private Shared Function Only(Of T As Form)() As T
-        Return Application.OpenForms.OfType(Of T)().Single()
     End Function
 
     <Fact>

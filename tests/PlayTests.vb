@@ -1,10 +1,6 @@
 Public Class PlayTests
     Implements IDisposable
 
-    Private Shared ReadOnly First As String() = {"https://www.youtube.com/watch?v=aaa", "First song", "3", "0.05 mins", "3 secs"}
-    Private Shared ReadOnly Second As String() = {"https://www.youtube.com/watch?v=bbb", "Second song", "4", "0.07 mins", "4 secs"}
-    Private Shared ReadOnly Invalid As String() = {"www.youtube.com/watch?v=ccc", "Third song", "5", "0.08 mins", "5 secs"}
-
     Public Sub Dispose() Implements IDisposable.Dispose
         Finish()
     End Sub
@@ -36,11 +32,17 @@ Public Class PlayTests
         Assert.Equal("0", main.cntfoxTextBox.Text)
     End Sub
 
+    ''' <summary>The main window with its start delay over and the trial's counter, tried on its own, standing still.</summary>
+    Private Shared Function StartHeld() As Form1
+        Dim main = StartMain(First, Second)
+        main.lodeTxt.Text = "3"
+        main.Timer1.Stop()
+        Return main
+    End Function
+
     <Fact>
     Public Sub PlayAllPlaysEachLinkAfterTheOnesBeforeItThenStops()
-        Dim main = StartMain(First, Second)
-        main.lodeTxt.Text = "3" ' the start delay ends now, and the trial's counter, tried on its own, stands still
-        main.Timer1.Stop()
+        Dim main = StartHeld()
         main.PlyAlComboBox.SelectedIndex = main.PlyAlComboBox.Items.IndexOf("On")
         Assert.True(main.plyallCheckBox.Checked)
         main.PlayToolStripMenuItem.PerformClick()
@@ -54,9 +56,7 @@ Public Class PlayTests
 
     <Fact>
     Public Sub ReplayPlaysTheLinkAgainUntilSetOff()
-        Dim main = StartMain(First, Second)
-        main.lodeTxt.Text = "3" ' the start delay ends now, and the trial's counter, tried on its own, stands still
-        main.Timer1.Stop()
+        Dim main = StartHeld()
         main.rplyCombobox.SelectedIndex = main.rplyCombobox.Items.IndexOf("On")
         Assert.True(main.reeplayCheckBox.Checked)
         main.PlayToolStripMenuItem.PerformClick()
@@ -79,7 +79,7 @@ Public Class PlayTests
             Assert.Equal({"Not a valid link"}, Boxes(AddressOf item.PerformClick))
             main.linksListBox.SelectedIndex = 0
             item.PerformClick()
-            Dim view = Application.OpenForms.OfType(Of preview)().Single()
+            Dim view = Only(Of preview)()
             Assert.Equal("Preview Video Link", view.Text)
             view.PauseMenuItem.PerformClick()
             Assert.Equal("Play", view.PauseMenuItem.Text)

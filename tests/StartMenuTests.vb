@@ -1,16 +1,11 @@
 Public Class StartMenuTests
     Implements IDisposable
 
-    Private Shared ReadOnly First As String() = {"https://www.youtube.com/watch?v=aaa", "First song", "3", "0.05 mins", "3 secs"}
     Private Const VendorPage As String = "http://www.vendor.example/ChristmasLinkPlayer.html"
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Finish()
     End Sub
-
-    Private Shared Function Only(Of T As Form)() As T
-        Return Application.OpenForms.OfType(Of T)().Single()
-    End Function
 
     <Fact>
     Public Sub AboutShowsTheProgramsDetails()

@@ -1,9 +1,6 @@
 Public Class StartTests
     Implements IDisposable
 
-    Private Shared ReadOnly First As String() = {"https://www.youtube.com/watch?v=aaa", "First song", "3", "0.05 mins", "3 secs"}
-    Private Shared ReadOnly Second As String() = {"https://www.youtube.com/watch?v=bbb", "Second song", "4", "0.07 mins", "4 secs"}
-
     Public Sub Dispose() Implements IDisposable.Dispose
         Finish()
     End Sub
