@@ -14,6 +14,15 @@ Module Harness
     Public ReadOnly Third As String() = {"https://www.youtube.com/watch?v=ccc", "Third song", "5", "0.08 mins", "5 secs"}
     Public ReadOnly Invalid As String() = {"www.youtube.com/watch?v=ccc", "Third song", "5", "0.08 mins", "5 secs"}
 
+    ''' <summary>Once for all tests: the stand-ins go first on PATH.</summary>
+    Sub New()
+        Environment.SetEnvironmentVariable("PATH", Path.Combine(Root, "stubs") & ":" & Environment.GetEnvironmentVariable("PATH"))
+        ' Web requests to other hosts than this machine go to a closed local port, so the licence
+        ' lookup is refused here
+        Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:9")
+        Environment.SetEnvironmentVariable("no_proxy", "127.0.0.1")
+    End Sub
+
     Private Function FindRoot() As String
         Dim dir = AppDomain.CurrentDomain.BaseDirectory
         While Not File.Exists(Path.Combine(dir, "prepare.sh"))
@@ -33,11 +42,6 @@ Module Harness
             File.WriteAllLines(Path.Combine(dir, names(i)), rows.Select(Function(r) r(column)))
         Next
         Environment.CurrentDirectory = dir
-        Environment.SetEnvironmentVariable("PATH", Path.Combine(Root, "stubs") & ":" & Environment.GetEnvironmentVariable("PATH"))
-        ' Web requests to other hosts than this machine go to a closed local port, so the licence
-        ' lookup is refused here
-        Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:9")
-        Environment.SetEnvironmentVariable("no_proxy", "127.0.0.1")
         Return dir
     End Function
 
