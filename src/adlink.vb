@@ -147,6 +147,8 @@ Public Class adlink
         Threading.Thread.Sleep(1000)
 
         Form1.Enabled = False
+        ' Mono ignores Close on a disabled form, where Windows closes it
+        Me.Enabled = True
         Me.Close()
 
     End Sub

@@ -81,6 +81,9 @@ Public Class ListTests
         Assert.Equal({"0.05 mins", "0.07 mins", "1.5 mins"}, Lines("Time.txt"))
         Assert.Equal({"3 secs", "4 secs", "1 mins 30 secs"}, Lines("hrmnsec.txt"))
         Assert.All(Columns(main), Sub(c) Assert.Equal(2, c.SelectedIndex))
+        Assert.Empty(Application.OpenForms.OfType(Of adlink)())
+        main.AdItemToolStripMenuItem.PerformClick()
+        Assert.True(Only(Of adlink)().Visible)
     End Sub
 
     <Fact>
