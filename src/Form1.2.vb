@@ -636,7 +636,7 @@ Partial Public Class Form1
         MsgBox("Description not found", MsgBoxStyle.Exclamation)
     End Sub
     Private Sub newfind(ByVal e As Object, ByVal o As System.EventArgs) Handles FnToolStripMenuItem.Click
-        FnToolStripMenuItem.Text = ""
+        FnToolStripMenuItem.SelectAll()
     End Sub
     ''' <summary>
     ''' Puts the lists back where the window opens with them, undoing Full and Section. The

@@ -179,12 +179,14 @@ Public Class ListTests
     <Fact>
     Public Sub FindSelectsTheFirstDescriptionHoldingTheText()
         Dim main = StartMain(First, Second, Third)
-        Dim enter = Sub() main.FnToolStripMenuItem.GetType().GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.FnToolStripMenuItem, {New KeyEventArgs(Keys.Enter)})
+        ' Enter in the box raises its Click, then its KeyUp, as the running program delivers it
+        Dim enter = Sub()
+                        main.FnToolStripMenuItem.PerformClick()
+                        main.FnToolStripMenuItem.GetType().GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.FnToolStripMenuItem, {New KeyEventArgs(Keys.Enter)})
+                    End Sub
         main.FnToolStripMenuItem.Text = "ond so"
         enter()
         Assert.All(Columns(main), Sub(c) Assert.Equal(1, c.SelectedIndex))
-        main.FnToolStripMenuItem.PerformClick()
-        Assert.Equal("", main.FnToolStripMenuItem.Text)
         main.FnToolStripMenuItem.Text = "Carol"
         Assert.Equal({"Description not found"}, Boxes(enter))
         Assert.All(Columns(main), Sub(c) Assert.Equal(1, c.SelectedIndex))
