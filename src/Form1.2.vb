@@ -317,7 +317,18 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        File.WriteAllLines("hrmnsec.txt", (From hms In hrsminsecsListBox.Items Select CStr(hms)).ToArray)
+        If Not File.Exists("hrmnsec.txt") Then
+            File.Create("hrmnsec.txt").Close()
+        End If
+        Dim file9 As Integer = FreeFile()
+
+        FileOpen(file9, "hrmnsec.txt", OpenMode.Output)
+
+        For Each hms In hrsminsecsListBox.Items
+            PrintLine(file9, hms.ToString)
+        Next
+
+        FileClose(file9)
     End Sub
     Private Sub Prevwsellnk(ByVal e As Object, ByVal o As System.EventArgs) Handles IEshllMenuItem.Click
         If linksListBox.SelectedIndex = -1 Then
