@@ -39,8 +39,8 @@ Public Class adlink
         linkadButton.Enabled = False
 
         If Form1.linksListBox.Items.Contains(s.ToString) = False Then
-            ' The link is added and saved before the page is fetched, so it remains in the list
-            ' even when the download fails.
+            ' The link is added and saved before the page is fetched; the Catch below takes it
+            ' out again when the download fails.
             Form1.linksListBox.Items.Add(Trim(s.ToString))
             Form1.savlst()
             Form1.linksListBox.Visible = True
@@ -54,10 +54,14 @@ Public Class adlink
                 ' This blocks the form until the whole page arrives; the raw HTML goes into the
                 ' hidden TextBox2 for Button1 to parse.
                 re = client.DownloadString(TextBox1.Text.ToString) 'returns the youtube page as a big string
-                
+                ' Button1 reads the title from the first "meta name=" tag, so a page without one fails here
+                If re.Contains("meta name=") = False Then Throw New WebException("No title in the page")
                 TextBox2.Text = re.ToString
             End Using
         Catch ex As Exception
+            Form1.linksListBox.Items.RemoveAt(Form1.linksListBox.Items.Count - 1)
+            Form1.savlst()
+            linkadButton.Enabled = True
             MsgBox("Error downloading")
             Exit Sub
 
@@ -84,7 +88,7 @@ Public Class adlink
 
         Me.Enabled = False
 
-        Dim cleaned As String
+        Dim cleaned As String = ""
         Dim mystring As String
         Dim mystring2 As String
         Dim counter As Integer
@@ -181,6 +185,7 @@ Public Class adlink
         Dim depth As Integer
 
         While Microsoft.VisualBasic.Left(mystring, 14) <> "length_seconds"
+            If mystring = "" Then Exit Sub
             Dim lenstr As Integer
             lenstr = Len(mystring.ToString)
             lenstr = lenstr - 1

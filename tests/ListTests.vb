@@ -87,6 +87,53 @@ Public Class ListTests
     End Sub
 
     <Fact>
+    Public Sub AddLinkTakesTheLinkBackWhenThePageGivesNoTitle()
+        Dim port = New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        port.Start()
+        Dim site = "http://127.0.0.1:" & CType(port.LocalEndpoint, Net.IPEndPoint).Port & "/"
+        port.Stop()
+        Dim server As New Net.HttpListener()
+        server.Prefixes.Add(site)
+        server.Start()
+        Dim serving As New Threading.Thread(
+            Sub()
+                Try
+                    Do
+                        Dim ctx = server.GetContext()
+                        Dim title = If(ctx.Request.Url.Query.Contains("kanji"), "<meta name=""title"" content=""ジングル"">", "")
+                        Dim body = Text.Encoding.UTF8.GetBytes("<html><head>" & title & "<title>x</title></head></html>")
+                        ctx.Response.ContentType = "text/html; charset=utf-8"
+                        ctx.Response.OutputStream.Write(body, 0, body.Length)
+                        ctx.Response.Close()
+                    Loop
+                Catch ex As Net.HttpListenerException
+                End Try
+            End Sub)
+        serving.Start()
+        Dim main = StartMain(First, Second)
+        main.paidBox.Checked = True
+        main.AdItemToolStripMenuItem.PerformClick()
+        Dim adder = Only(Of adlink)()
+        ' No server on port 9, and a page with no title tag
+        For Each page In {"http://127.0.0.1:9/youtube/watch?v=gone", site & "youtube/watch?v=none"}
+            adder.TextBox1.Text = page
+            Assert.Equal({"Error downloading"}, Boxes(AddressOf adder.linkadButton.PerformClick))
+            Assert.Equal({First(0), Second(0)}, Lines("Links.txt"))
+            Assert.True(adder.linkadButton.Enabled)
+        Next
+        Assert.Empty(Application.OpenForms.OfType(Of scnds)())
+        adder.Button2.PerformClick()
+        Assert.Equal(2, main.secsListBox.Items.Count)
+
+        ' A title with no letter that the filter keeps gives an empty description
+        adder.TextBox1.Text = site & "youtube/watch?v=kanji"
+        adder.linkadButton.PerformClick()
+        server.Stop()
+        Assert.Equal({First(1), Second(1), ""}, Lines("Descs.txt"))
+        Assert.True(Only(Of scnds)().Visible)
+    End Sub
+
+    <Fact>
     Public Sub RemoveTakesTheRowOutOfEveryColumnAndFile()
         Dim main = StartMain(First, Second, Third)
         main.paidBox.Checked = True
