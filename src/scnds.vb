@@ -13,14 +13,13 @@ Public Class scnds
     Public myCaller As Form1
 
     ''' <summary>
-    ''' Done handler. Precondition: totalTextBox holds a whole-number string. Empty text shows a
-    ''' message and returns with nothing changed and the dialog still open. Other text reaches the
-    ''' CInt further down. Text that CInt cannot read throws there, after cntListBox, secsListBox
-    ''' and hrsminsecsListBox have already been changed.
+    ''' Done handler. Text that is not a number, such as empty text or "." alone, shows a message
+    ''' and returns with nothing changed and the dialog still open. A number reaches the CInt
+    ''' further down.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        'making sure total has text in it
-        If totalTextBox.Text = "" Then
+        'making sure total has a number in it
+        If IsNumeric(totalTextBox.Text) = False Then
             MsgBox("Please enter video length in seconds.")
             Exit Sub
         End If
@@ -644,16 +643,16 @@ Public Class scnds
         Dim minni As Integer = 0
         Dim seci As Integer = 0
         If hoursTextBox.Text <> "" Then
-            ' CInt rounds a fraction half to even and throws on text it cannot read. Integer holds
-            ' at most 2,147,483,647, so hours above 596,523 overflow: 596,524 × 3600 =
-            ' 2,147,486,400. Under the default overflow checking that throws.
-            houri = CInt(hoursTextBox.Text) * 3600
+            ' Val reads the number the text starts with, so "1.5" hours is 5400 seconds and "."
+            ' alone is 0. Integer holds at most 2,147,483,647, so hours above 596,523 overflow:
+            ' 596,524 × 3600 = 2,147,486,400. Under the default overflow checking that throws.
+            houri = CInt(Val(hoursTextBox.Text) * 3600)
         End If
         If minstextbox.Text <> "" Then
-            minni = CInt(minstextbox.Text) * 60
+            minni = CInt(Val(minstextbox.Text) * 60)
         End If
         If secsTextBox.Text <> "" Then
-            seci = CInt(secsTextBox.Text)
+            seci = CInt(Val(secsTextBox.Text))
         End If
         ' The sum is checked the same way: 596,523 hours (2,147,482,800 seconds) plus 80 minutes
         ' (4,800) also overflows.

@@ -66,7 +66,14 @@ Public Class ListTests
         Assert.Equal("Jingle Bells amp more", CStr(main.descListBox.Items(2)))
         Assert.False(main.Enabled)
         Dim lengths = Only(Of scnds)()
-        Assert.Equal({"Please enter video length in seconds."}, Boxes(AddressOf lengths.Button1.PerformClick))
+        For Each total In {"", "."}
+            lengths.totalTextBox.Text = total
+            Assert.Equal({"Please enter video length in seconds."}, Boxes(AddressOf lengths.Button1.PerformClick))
+        Next
+        lengths.hoursTextBox.Text = "1.5"
+        lengths.minstextbox.Text = "."
+        lengths.calkButton.PerformClick()
+        Assert.Equal("5400", lengths.totalTextBox.Text)
         lengths.hoursTextBox.Text = ""
         lengths.minstextbox.Text = "1"
         lengths.secsTextBox.Text = "30"
