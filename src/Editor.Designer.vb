@@ -36,6 +36,7 @@ Partial Class Editor
         '
         Me.TextBox1.Location = New System.Drawing.Point(138, 55)
         Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.ReadOnly = True
         Me.TextBox1.Size = New System.Drawing.Size(435, 20)
         Me.TextBox1.TabIndex = 7
         '

@@ -14,7 +14,7 @@ Public Class Editor
             Exit Sub
         End If
         Dim s As String = TextBox1.Text
-        If Microsoft.VisualBasic.Left(s, 3) <> "htt" Then
+        If Microsoft.VisualBasic.Left(TextBox2.Text, 3) <> "htt" Then
             MsgBox("Not a valid link", vbExclamation)
             Exit Sub
         End If

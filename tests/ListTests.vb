@@ -177,6 +177,8 @@ Public Class ListTests
         main.EdtLinkToolStripMenuItem.PerformClick()
         Dim link = Only(Of Editor)()
         Assert.Equal({"No link entered"}, Boxes(AddressOf link.edtrButton.PerformClick))
+        link.TextBox2.Text = "www.youtube.com/watch?v=new"
+        Assert.Equal({"Not a valid link"}, Boxes(AddressOf link.edtrButton.PerformClick))
         link.TextBox2.Text = "https://www.youtube.com/watch?v=new"
         link.edtrButton.PerformClick()
         Assert.Equal({First(0), "https://www.youtube.com/watch?v=new"}, Lines("Links.txt"))
