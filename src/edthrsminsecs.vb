@@ -13,10 +13,12 @@ Public Class edthrsminsecs
             Form1.hrsminsecsListBox.Items.RemoveAt(result)
             Form1.hrsminsecsListBox.Items.Insert(result, hoursTextBox.Text.ToString + "hrs")
             Form1.savhrminsec()
+            Me.Close()
         ElseIf hoursTextBox.Text <> "" And minstextbox.Text <> "" And secsTextBox.Text = "" Then
             Form1.hrsminsecsListBox.Items.RemoveAt(result)
             Form1.hrsminsecsListBox.Items.Insert(result, hoursTextBox.Text.ToString + " hrs" + minstextbox.Text + " mins")
             Form1.savhrminsec()
+            Me.Close()
         ElseIf hoursTextBox.Text <> "" And minstextbox.Text <> "" And secsTextBox.Text <> "" Then
             Form1.hrsminsecsListBox.Items.RemoveAt(result)
             Form1.hrsminsecsListBox.Items.Insert(result, hoursTextBox.Text.ToString + " hrs" + minstextbox.Text + _
