@@ -193,25 +193,24 @@ Public Class scnds
     ''' Character filter for totalTextBox. It rejects ASCII letters and the punctuation listed
     ''' below. Digits, ".", spaces and non-ASCII characters pass, so the text can still be something
     ''' CInt cannot read, such as "." alone. On a match it shows a message and puts back tempS, the
-    ''' text with its last character removed. That is the last character whichever one matched, so a
-    ''' bad character in the middle or inside a pasted block is not the one taken off first.
+    ''' text without the listed characters, so digits after a bad character in the middle stay.
     ''' </summary>
     Private Sub totalTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles totalTextBox.TextChanged
         Dim tempS = totalTextBox.Text
         Dim tempL As Integer
-        ' With empty text tempS stays empty. With one character it becomes "", so a single
-        ' rejected character clears the box.
+        ' tempS drops printable ASCII other than digits and ".", which is what the checks below
+        ' list, so a single rejected character clears the box.
         If Len(tempS) > 0 Then
             tempL = Len(totalTextBox.Text)
             tempL = tempL - 1
-            tempS = Microsoft.VisualBasic.Left(totalTextBox.Text, tempL)
+            tempS = System.Text.RegularExpressions.Regex.Replace(totalTextBox.Text, "[!-~-[0-9.]]", "")
         End If
 
         ' InStr returns the 1-based position of the match or 0, and a non-zero result counts as
         ' True. Assigning Text raises TextChanged again before the remaining checks here run. The
-        ' nested call checks the shortened text and keeps trimming from the end until no listed
-        ' character is left. For example, typing "x" into the middle to make "1x23" ends as "1"
-        ' after three messages. The checks that follow in this call then find nothing more.
+        ' nested call finds no listed character left. For example, typing "x" into the middle to
+        ' make "1x23" ends as "123" after one message. The checks that follow in this call then find
+        ' nothing more.
         If InStr(1, totalTextBox.Text, "a") Then
             MsgBox("You entered a invalid character")
             totalTextBox.Text = tempS
@@ -672,7 +671,7 @@ Public Class scnds
     End Sub
 
     ''' <summary>
-    ''' Same filter and end-trimming as the total box. Deleting back to empty is allowed:
+    ''' Same filter as the total box. Deleting back to empty is allowed:
     ''' calkButton_Click then counts 0 hours, and in the Done handler an empty box changes which
     ''' format is written.
     ''' </summary>
@@ -682,7 +681,7 @@ Public Class scnds
         If Len(tempS) > 0 Then
             tempL = Len(hoursTextBox.Text)
             tempL = tempL - 1
-            tempS = Microsoft.VisualBasic.Left(hoursTextBox.Text, tempL)
+            tempS = System.Text.RegularExpressions.Regex.Replace(hoursTextBox.Text, "[!-~-[0-9.]]", "")
         End If
 
         If InStr(1, hoursTextBox.Text, "a") Then
@@ -1117,7 +1116,7 @@ Public Class scnds
         If Len(tempS) > 0 Then
             tempL = Len(minstextbox.Text)
             tempL = tempL - 1
-            tempS = Microsoft.VisualBasic.Left(minstextbox.Text, tempL)
+            tempS = System.Text.RegularExpressions.Regex.Replace(minstextbox.Text, "[!-~-[0-9.]]", "")
         End If
 
         If InStr(1, minstextbox.Text, "a") Then
@@ -1557,7 +1556,7 @@ Public Class scnds
         If Len(tempS) > 0 Then
             tempL = Len(secsTextBox.Text)
             tempL = tempL - 1
-            tempS = Microsoft.VisualBasic.Left(secsTextBox.Text, tempL)
+            tempS = System.Text.RegularExpressions.Regex.Replace(secsTextBox.Text, "[!-~-[0-9.]]", "")
         End If
 
         If InStr(1, secsTextBox.Text, "a") Then
