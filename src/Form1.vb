@@ -369,7 +369,7 @@ L0:
             ElseIf iv >= 3600 Then
                 Dim howmanyhrs As Double
                 howmanyhrs = iv / 3600
-                If howmanyhrs.ToString.Contains(".") = True Then
+                If howmanyhrs Mod 1 <> 0 Then
                     Dim rd As Double = System.Math.Round(howmanyhrs, 2)
                     dechrsListBox.Items.Add(rd.ToString + " hrs")
 

@@ -1266,10 +1266,8 @@ Public Class edttim
                 ' Example: 5400 s gives 1.5 hrs, 7200 s gives 2 hrs and 4000 s gives 1.111...,
                 ' which is written as 1.11 hrs.
                 Dim divide As Double = tmtot / 3600
-                ' Double.ToString uses the current culture's decimal separator. Where that
-                ' separator is a comma, this test is false and the value is written without
-                ' rounding.
-                If divide.ToString.Contains(".") Then
+                ' A quotient with a fraction is rounded, whatever the culture's decimal separator.
+                If divide Mod 1 <> 0 Then
                     Dim NewValue As Double = Math.Round(divide, 2)
                     Form1.dechrsListBox.Items.Insert(CType(nmbrBox.Text, Integer), NewValue.ToString & " hrs")
                     MsgBox(NewValue.ToString & " hrs")

@@ -134,13 +134,11 @@ Public Class scnds
             Form1.dechrsListBox.Items.Add((Rndd.ToString) & " mins")
         ElseIf secd >= 3600 Then
             ' An hour or more goes in as hours: 5400 gives "1.5 hrs", 4000 gives "1.11 hrs" and
-            ' 7200 gives "2 hrs". The "." test reads Double.ToString, which follows the current
-            ' culture. Where the decimal separator is a comma the test is false, and the unrounded
-            ' quotient is written, e.g. "1,11111111111111 hrs". For whole quotients both branches
-            ' would give the same text.
+            ' 7200 gives "2 hrs". A quotient with a fraction is rounded whatever the culture's
+            ' decimal separator; a whole one has no separator in its text, so the ElseIf holds.
             Dim Dbl As Double = secd / 3600
             Dim Rnd2 As Double
-            If Dbl.ToString.Contains(".") Then
+            If Dbl Mod 1 <> 0 Then
                 Rnd2 = Math.Round(Dbl, 2)
                 Form1.dechrsListBox.Items.Add((Rnd2.ToString) & " hrs")
             ElseIf Dbl.ToString.Contains(".") = False Then
