@@ -101,6 +101,34 @@ Module Harness
     End Function
 
     ''' <summary>
+    ''' Starts a web server on a free port of 127.0.0.1 that answers each request, until Stop, with a
+    ''' page whose head holds head(query). Its one prefix is the address to ask.
+    ''' </summary>
+    Public Function Serve(head As Func(Of String, String)) As Net.HttpListener
+        Dim port = New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        port.Start()
+        Dim server As New Net.HttpListener()
+        server.Prefixes.Add("http://127.0.0.1:" & CType(port.LocalEndpoint, Net.IPEndPoint).Port & "/")
+        port.Stop()
+        server.Start()
+        Dim serving As New Threading.Thread(
+            Sub()
+                Try
+                    Do
+                        Dim ctx = server.GetContext()
+                        Dim body = Text.Encoding.UTF8.GetBytes("<html><head>" & head(ctx.Request.Url.Query) & "<title>x</title></head></html>")
+                        ctx.Response.ContentType = "text/html; charset=utf-8"
+                        ctx.Response.OutputStream.Write(body, 0, body.Length)
+                        ctx.Response.Close()
+                    Loop
+                Catch ex As Net.HttpListenerException
+                End Try
+            End Sub)
+        serving.Start()
+        Return server
+    End Function
+
+    ''' <summary>
     ''' A file's lines. The stand-ins write their logs on their own time, so this waits up to 5 s
     ''' for at least count lines.
     ''' </summary>

@@ -33,21 +33,8 @@ Public Class ListTests
 
     <Fact>
     Public Sub AddLinkChecksDownloadsTheTitleAndAppendsTheLengths()
-        Dim port = New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        port.Start()
-        Dim page = "http://127.0.0.1:" & CType(port.LocalEndpoint, Net.IPEndPoint).Port & "/youtube/watch?v=new"
-        port.Stop()
-        Dim server As New Net.HttpListener()
-        server.Prefixes.Add(page.Substring(0, page.IndexOf("/youtube")) & "/")
-        server.Start()
-        Dim serving As New Threading.Thread(
-            Sub()
-                Dim ctx = server.GetContext()
-                Dim body = Text.Encoding.UTF8.GetBytes("<html><head><meta name=""title"" content=""Jingle Bells &amp; more""><title>x</title></head></html>")
-                ctx.Response.OutputStream.Write(body, 0, body.Length)
-                ctx.Response.Close()
-            End Sub)
-        serving.Start()
+        Dim server = Serve(Function(query) "<meta name=""title"" content=""Jingle Bells &amp; more"">")
+        Dim page = server.Prefixes.First() & "youtube/watch?v=new"
         Dim main = StartMain(First, Second)
         main.paidBox.Checked = True
         main.AdItemToolStripMenuItem.PerformClick()
@@ -60,7 +47,6 @@ Public Class ListTests
 
         adder.TextBox1.Text = page
         adder.linkadButton.PerformClick()
-        serving.Join()
         server.Stop()
         Assert.Equal({First(0), Second(0), page}, Lines("Links.txt"))
         Assert.Equal("Jingle Bells amp more", CStr(main.descListBox.Items(2)))
@@ -95,28 +81,8 @@ Public Class ListTests
 
     <Fact>
     Public Sub AddLinkTakesTheLinkBackWhenThePageGivesNoTitle()
-        Dim port = New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        port.Start()
-        Dim site = "http://127.0.0.1:" & CType(port.LocalEndpoint, Net.IPEndPoint).Port & "/"
-        port.Stop()
-        Dim server As New Net.HttpListener()
-        server.Prefixes.Add(site)
-        server.Start()
-        Dim serving As New Threading.Thread(
-            Sub()
-                Try
-                    Do
-                        Dim ctx = server.GetContext()
-                        Dim title = If(ctx.Request.Url.Query.Contains("kanji"), "<meta name=""title"" content=""ジングル"">", "")
-                        Dim body = Text.Encoding.UTF8.GetBytes("<html><head>" & title & "<title>x</title></head></html>")
-                        ctx.Response.ContentType = "text/html; charset=utf-8"
-                        ctx.Response.OutputStream.Write(body, 0, body.Length)
-                        ctx.Response.Close()
-                    Loop
-                Catch ex As Net.HttpListenerException
-                End Try
-            End Sub)
-        serving.Start()
+        Dim server = Serve(Function(query) If(query.Contains("kanji"), "<meta name=""title"" content=""ジングル"">", ""))
+        Dim site = server.Prefixes.First()
         Dim main = StartMain(First, Second)
         main.paidBox.Checked = True
         main.AdItemToolStripMenuItem.PerformClick()
