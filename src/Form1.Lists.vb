@@ -63,7 +63,7 @@ Partial Public Class Form1
     ''' positnTextBox is a counter driven by posTimer. The sequence 0, 1, 2 and back to 0 samples
     ''' the cursor on every second tick. CInt throws on empty or non-numeric text.
     ''' </summary>
-    Private Sub posit1(ByVal e As Object, ByVal o As System.EventArgs) Handles positnTextBox.TextChanged
+    Private Sub positnTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles positnTextBox.TextChanged
         Dim lodtxt As String = positnTextBox.Text
         Dim val01 As Integer = CInt(lodtxt)
         If val01 = 1 Then
@@ -82,13 +82,13 @@ Partial Public Class Form1
             positnTextBox.Text = "0".ToString
         End If
     End Sub
-    Private Sub positiontimr(ByVal e As Object, ByVal o As System.EventArgs) Handles posTimer.Tick
+    Private Sub posTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles posTimer.Tick
         Dim trtex As String = positnTextBox.Text
         Dim trnum As Integer = CInt(trtex)
 
         positnTextBox.Text = (trnum + 1)
     End Sub
-    Private Sub Timer1_Tick(ByVal e As Object, ByVal o As System.EventArgs) Handles Timer1.Tick
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim laztxt As String = txtTime.Text
         Dim ntim As Integer = CInt(laztxt)
         txtTime.Text = (ntim + 1)
@@ -98,7 +98,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Only one adlink form may be open. It is found by its Name.
     ''' </summary>
-    Private Sub AddIT(ByVal e As Object, ByVal o As System.EventArgs) Handles AdItemToolStripMenuItem.Click
+    Private Sub AddIT(ByVal sender As Object, ByVal e As System.EventArgs) Handles AdItemToolStripMenuItem.Click
         Dim frmitem As FormCollection = Application.OpenForms()
         Dim fr As Form
 
@@ -132,10 +132,10 @@ Partial Public Class Form1
 
 
     End Sub
-    Private Sub shwlnks(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub shwlnks(ByVal sender As Object, ByVal e As System.EventArgs)
         linksListBox.Visible = True
     End Sub
-    Private Sub hidelnks(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub hidelnks(ByVal sender As Object, ByVal e As System.EventArgs)
         linksListBox.Visible = False
     End Sub
 
@@ -143,7 +143,7 @@ Partial Public Class Form1
     ''' All six list boxes hold one row per link at the same index. Removal must hit every box at
     ''' one index to keep them aligned.
     ''' </summary>
-    Private Sub Removeselddipe(ByVal e As Object, ByVal o As System.EventArgs) Handles RamvSelectedToolStripMenuItem.Click, RamovSlectedToolStripMenuItem.Click, RmoveSelectedToolStripMenuItem.Click
+    Private Sub RemoveSelected(ByVal sender As Object, ByVal e As System.EventArgs) Handles RamvSelectedToolStripMenuItem.Click, RamovSlectedToolStripMenuItem.Click, RmoveSelectedToolStripMenuItem.Click
         If paidBox.CheckState = CheckState.Unchecked Then
             Dim prmt As String
             Dim hdr As String
@@ -330,7 +330,7 @@ Partial Public Class Form1
 
         FileClose(file9)
     End Sub
-    Private Sub Prevwsellnk(ByVal e As Object, ByVal o As System.EventArgs) Handles IEshllMenuItem.Click
+    Private Sub Prevwsellnk(ByVal sender As Object, ByVal e As System.EventArgs) Handles IEshllMenuItem.Click
         If linksListBox.SelectedIndex = -1 Then
             MsgBox("Link not selected", MsgBoxStyle.Exclamation)
             Exit Sub
@@ -358,7 +358,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub PreviewItem(ByVal e As Object, ByVal o As System.EventArgs) Handles IEViewToolStripMenuItem.Click
+    Private Sub PreviewItem(ByVal sender As Object, ByVal e As System.EventArgs) Handles IEViewToolStripMenuItem.Click
         If linksListBox.SelectedIndex = -1 Then
             MsgBox("Link not selected", MsgBoxStyle.Exclamation)
             Exit Sub
@@ -384,7 +384,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub AddLink(ByVal e As Object, ByVal o As System.EventArgs) Handles AddLiToolStripMenuItem.Click, adlnkmowseMenu.Click
+    Private Sub AddLink(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddLiToolStripMenuItem.Click, adlnkmowseMenu.Click
         Dim frmitem As FormCollection = Application.OpenForms()
         Dim fr As Form
         For Each fr In frmitem
@@ -418,7 +418,7 @@ Partial Public Class Form1
     ''' Removes the row from the links, descriptions and seconds lists only, and saves only those
     ''' three files.
     ''' </summary>
-    Private Sub Plaplaok(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub RemoveLinkDescSecs(ByVal sender As Object, ByVal e As System.EventArgs)
         If linksListBox.SelectedIndex = -1 Then
             MsgBox("Link not selected", MsgBoxStyle.Exclamation)
             Exit Sub
@@ -434,7 +434,7 @@ Partial Public Class Form1
         savsecslst()
 
     End Sub
-    Private Sub editiderst(ByVal e As Object, ByVal o As System.EventArgs) Handles EdtLinkToolStripMenuItem.Click
+    Private Sub editlink(ByVal sender As Object, ByVal e As System.EventArgs) Handles EdtLinkToolStripMenuItem.Click
         If linksListBox.SelectedIndex = -1 Then
             MsgBox("Link not selected", MsgBoxStyle.Exclamation)
             Exit Sub
@@ -450,7 +450,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub playselectedinoppnewfird(ByVal e As Object, ByVal o As System.EventArgs) Handles PreviewToolStripMenuItem1.Click, PlayToolStripMenuItem.Click, PlaymseMenuItem.Click, FirefoxViewToolStripMenuItem.Click
+    Private Sub playselectedinfirefox(ByVal sender As Object, ByVal e As System.EventArgs) Handles PreviewToolStripMenuItem1.Click, PlayToolStripMenuItem.Click, PlaymseMenuItem.Click, FirefoxViewToolStripMenuItem.Click
         ' wnvrsn must be "32" or "64". Any other value skips the Firefox check here, and no
         ' browser is launched below.
         If wnvrsn.Text = "32".ToString Then
@@ -518,7 +518,7 @@ Partial Public Class Form1
         clickzilla()
 
     End Sub
-    Private Sub dltselecteddescToolStripMenuItem_Click(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub dltselecteddescToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         If linksListBox.SelectedIndex = -1 Then
             MsgBox("Link not selected", MsgBoxStyle.Exclamation)
             Exit Sub
@@ -530,7 +530,7 @@ Partial Public Class Form1
         savdesclst()
 
     End Sub
-    Private Sub editdesc(ByVal e As Object, ByVal o As System.EventArgs) Handles EdtSelectedToolStripMenuItem.Click
+    Private Sub editdesc(ByVal sender As Object, ByVal e As System.EventArgs) Handles EdtSelectedToolStripMenuItem.Click
         If descListBox.SelectedIndex = -1 Then
             MsgBox("Description not selected", MsgBoxStyle.Exclamation)
             Exit Sub
@@ -542,7 +542,7 @@ Partial Public Class Form1
         secfrm.Show()
         secfrm.TextBox1.Text = descListBox.Items(inden)
     End Sub
-    Private Sub editdescr(ByVal e As Object, ByVal o As System.EventArgs) Handles edtdescmoseMenu.Click
+    Private Sub editdescr(ByVal sender As Object, ByVal e As System.EventArgs) Handles edtdescmoseMenu.Click
         If descListBox.SelectedIndex = -1 Then
             MsgBox("Description not selected", MsgBoxStyle.Exclamation)
             Exit Sub
@@ -555,7 +555,7 @@ Partial Public Class Form1
         secfrm.TextBox1.Text = descListBox.Items(inden)
 
     End Sub
-    Private Sub dingdongditch(ByVal e As Object, ByVal o As System.EventArgs) Handles lodeTimer.Tick
+    Private Sub lodeTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lodeTimer.Tick
         Dim laztxt As String = lodeTxt.Text
         Dim ntim As Integer = CInt(laztxt)
         lodeTxt.Text = (ntim + 1)
@@ -564,7 +564,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' lodeTimer is a start delay. On its third tick it hands over to Timer1 and stops itself.
     ''' </summary>
-    Private Sub dingtick(ByVal e As Object, ByVal o As System.EventArgs) Handles lodeTxt.TextChanged
+    Private Sub lodeTxt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lodeTxt.TextChanged
         Dim laztxt As String = lodeTxt.Text
         Dim ntim As Integer = CInt(laztxt)
         If ntim = 3 Then
@@ -574,10 +574,10 @@ Partial Public Class Form1
             lodeTimer.Enabled = False
         End If
     End Sub
-    Private Sub dirxonix(ByVal e As Object, ByVal o As System.EventArgs) Handles dlyTextBox.TextChanged
+    Private Sub dlyTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dlyTextBox.TextChanged
 
     End Sub
-    Private Sub sizestttm(ByVal e As Object, ByVal o As System.EventArgs) Handles FllToolStripMenuItem.Click
+    Private Sub fullShow(ByVal sender As Object, ByVal e As System.EventArgs) Handles FllToolStripMenuItem.Click
         cntListBox.Height = Me.Height - 55
 
         dechrsListBox.Height = Me.Height - 55
@@ -593,7 +593,7 @@ Partial Public Class Form1
         secsListBox.Top = 23
 
     End Sub
-    Private Sub twohaveset(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub halfShow(ByVal sender As Object, ByVal e As System.EventArgs)
         cntListBox.Top = Me.Height / 2
         linksListBox.Top = Me.Height / 2
         descListBox.Top = Me.Height / 2
@@ -603,7 +603,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' The edtsecs form gets the row index as text. TextBox1 is filled after Show.
     ''' </summary>
-    Private Sub editslec(ByVal e As Object, ByVal o As System.EventArgs) Handles edtsecsMenuItem.Click
+    Private Sub editsecs(ByVal sender As Object, ByVal e As System.EventArgs) Handles edtsecsMenuItem.Click
         If secsListBox.SelectedIndex = -1 Then
             MsgBox("Seconds not selected!", MsgBoxStyle.Exclamation)
             Exit Sub
@@ -614,7 +614,7 @@ Partial Public Class Form1
         frmedtsec.Show()
         frmedtsec.TextBox1.Text = secsListBox.Items(indxin)
     End Sub
-    Private Sub edittim(ByVal e As Object, ByVal o As System.EventArgs) Handles edttimMenuItem.Click
+    Private Sub edittim(ByVal sender As Object, ByVal e As System.EventArgs) Handles edttimMenuItem.Click
         If dechrsListBox.SelectedIndex = -1 Then
             MsgBox("Time not selected!", MsgBoxStyle.Exclamation)
             Exit Sub
@@ -623,7 +623,7 @@ Partial Public Class Form1
         frmedttim.nmbrBox.Text = dechrsListBox.SelectedIndex.ToString
         frmedttim.Show()
     End Sub
-    Private Sub edithrminsec(ByVal e As Object, ByVal o As System.EventArgs) Handles ToolStripMenuItem6.Click
+    Private Sub edithrminsec(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem6.Click
         If hrsminsecsListBox.SelectedIndex = -1 Then
             MsgBox("Total time not selected!", MsgBoxStyle.Exclamation)
             Exit Sub
@@ -633,11 +633,11 @@ Partial Public Class Form1
         frmedthms.Show()
     End Sub
     ''' <summary>
-    ''' Enter selects the first description holding the typed text, and through Sleelec its row in
-    ''' every list.
+    ''' Enter selects the first description holding the typed text, and through
+    ''' linksListBox_SelectedIndexChanged its row in every list.
     ''' </summary>
-    Private Sub finddesc(ByVal e As Object, ByVal o As KeyEventArgs) Handles FnToolStripMenuItem.KeyUp
-        If o.KeyCode <> Keys.Enter Then Exit Sub
+    Private Sub finddesc(ByVal sender As Object, ByVal e As KeyEventArgs) Handles FnToolStripMenuItem.KeyUp
+        If e.KeyCode <> Keys.Enter Then Exit Sub
         For indx = 0 To descListBox.Items.Count - 1
             If descListBox.Items(indx).ToString.Contains(FnToolStripMenuItem.Text) Then
                 linksListBox.SelectedIndex = indx
@@ -646,14 +646,14 @@ Partial Public Class Form1
         Next
         MsgBox("Description not found", MsgBoxStyle.Exclamation)
     End Sub
-    Private Sub newfind(ByVal e As Object, ByVal o As System.EventArgs) Handles FnToolStripMenuItem.Click
+    Private Sub newfind(ByVal sender As Object, ByVal e As System.EventArgs) Handles FnToolStripMenuItem.Click
         FnToolStripMenuItem.SelectAll()
     End Sub
     ''' <summary>
     ''' Puts the lists back where the window opens with them, undoing Full and Section. The
     ''' designer gives all six the same top and height.
     ''' </summary>
-    Private Sub firstShow(ByVal e As Object, ByVal o As System.EventArgs) Handles FrstMenuItem.Click
+    Private Sub firstShow(ByVal sender As Object, ByVal e As System.EventArgs) Handles FrstMenuItem.Click
         For Each lst In {cntListBox, linksListBox, descListBox, hrsminsecsListBox, dechrsListBox, secsListBox}
             lst.Top = frsttop
             lst.Height = frstheight
@@ -664,7 +664,7 @@ Partial Public Class Form1
     ''' Same removal flow as the other remove handler. The licence prompt, alignment and
     ''' save-before-clear rules apply equally.
     ''' </summary>
-    Private Sub Remveselec(ByVal e As Object, ByVal o As System.EventArgs) Handles RemToolStripMenuItem.Click
+    Private Sub RemToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RemToolStripMenuItem.Click
         If paidBox.CheckState = CheckState.Unchecked Then
             Dim prmt As String
             Dim hdr As String
@@ -733,7 +733,7 @@ Partial Public Class Form1
         linksListBox.SelectedIndex = indxcnt
 
     End Sub
-    Private Sub Cplnkopi(ByVal e As Object, ByVal o As System.EventArgs) Handles CopyMenuItem.Click
+    Private Sub copylink(ByVal sender As Object, ByVal e As System.EventArgs) Handles CopyMenuItem.Click
         If paidBox.CheckState = CheckState.Unchecked Then
             Dim prmt As String
             Dim hdr As String
@@ -758,7 +758,7 @@ Partial Public Class Form1
         End If
         Clipboard.SetText(linksListBox.SelectedItem.ToString)
     End Sub
-    Private Sub Sleelec(ByVal e As Object, ByVal o As System.EventArgs) Handles linksListBox.SelectedIndexChanged
+    Private Sub linksListBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles linksListBox.SelectedIndexChanged
         ' The index is saved before dechrsListBox is cleared, then applied to every list so all
         ' rows stay on one entry.
         Dim value01 As Integer = linksListBox.SelectedIndex
@@ -768,7 +768,7 @@ Partial Public Class Form1
         End If
         dechrsListBox.SelectedIndex = -1
         ' Setting an index equal to the current one raises no SelectedIndexChanged. This stops
-        ' this handler and linkyselcindx from calling each other endlessly.
+        ' this handler and selectlinkindex from calling each other endlessly.
         linksListBox.SelectedIndex = value01
         cntListBox.SelectedIndex = value01
         descListBox.SelectedIndex = value01
@@ -784,12 +784,12 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Choosing a row in any other column selects the matching link, which through Sleelec selects
-    ''' that row in every list.
+    ''' Choosing a row in any other column selects the matching link, which through
+    ''' linksListBox_SelectedIndexChanged selects that row in every list.
     ''' </summary>
-    Private Sub linkyselcindx(ByVal e As Object, ByVal o As System.EventArgs) Handles cntListBox.SelectedIndexChanged,
+    Private Sub selectlinkindex(ByVal sender As Object, ByVal e As System.EventArgs) Handles cntListBox.SelectedIndexChanged,
         dechrsListBox.SelectedIndexChanged, dechrsListBox.TextChanged, descListBox.SelectedIndexChanged, hrsminsecsListBox.SelectedIndexChanged, secsListBox.SelectedIndexChanged
-        linksListBox.SelectedIndex = CType(e, ListBox).SelectedIndex
+        linksListBox.SelectedIndex = CType(sender, ListBox).SelectedIndex
 
     End Sub
 
@@ -797,7 +797,7 @@ Partial Public Class Form1
     ''' Height / 16 is a Double rounded on assignment, while \ is integer division. For a form 800
     ''' high, each list is 50 high and its top is at 350.
     ''' </summary>
-    Private Sub secondShow(ByVal e As Object, ByVal o As System.EventArgs) Handles SectionMenuItem.Click
+    Private Sub secondShow(ByVal sender As Object, ByVal e As System.EventArgs) Handles SectionMenuItem.Click
         linksListBox.Height = Me.Height / 16
         descListBox.Height = Me.Height / 16
         secsListBox.Height = Me.Height / 16

@@ -360,7 +360,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub rplyCombobox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rplyCombobox.SelectedIndexChanged
+    Private Sub rplyCombobox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rplyCombobox.SelectedIndexChanged
         If rplyCombobox.Text = CStr("On").ToString Then
             reeplayCheckBox.CheckState = CheckState.Checked
         ElseIf rplyCombobox.Text = CStr("Off").ToString Then
