@@ -10,8 +10,8 @@ Partial Class Form1
     Friend WithEvents positnTextBox As System.Windows.Forms.TextBox
     Friend WithEvents linksListBox As System.Windows.Forms.ListBox
     Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AdItemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RamvSelectedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddItemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RemoveSelectedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PreviewMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents linksContextMenuStrip As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents AddLiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -19,7 +19,7 @@ Partial Class Form1
     Friend WithEvents PreviewToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents descListBox As System.Windows.Forms.ListBox
     Friend WithEvents descripContextMenuStrip As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents edtdescmoseMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents edtdescmouseMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EdtSelectedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
@@ -28,8 +28,8 @@ Partial Class Form1
     Friend WithEvents scrnTxt As System.Windows.Forms.TextBox
     Friend WithEvents yStrtTextBox As System.Windows.Forms.TextBox
     Friend WithEvents xStrtTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents lodeTimer As System.Windows.Forms.Timer
-    Friend WithEvents lodeTxt As System.Windows.Forms.TextBox
+    Friend WithEvents loadTimer As System.Windows.Forms.Timer
+    Friend WithEvents loadTxt As System.Windows.Forms.TextBox
     Friend WithEvents dlyTextBox As System.Windows.Forms.TextBox
     Friend WithEvents mvdCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents secsListBox As System.Windows.Forms.ListBox
@@ -52,8 +52,8 @@ Partial Class Form1
     Friend WithEvents minitButton As System.Windows.Forms.Button
     Friend WithEvents IEViewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents IEshllMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RamovSlectedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents adlnkmowseMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RemovemouseMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents adlnkmouseMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents hrsminsecsListBox As System.Windows.Forms.ListBox
     Friend WithEvents hrsButton As System.Windows.Forms.Button
     Friend WithEvents hrminsecContextMenuStrip As System.Windows.Forms.ContextMenuStrip
@@ -66,13 +66,13 @@ Partial Class Form1
     Friend WithEvents List2 As System.Windows.Forms.ListBox
     Friend WithEvents List3 As System.Windows.Forms.ListBox
     Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents RmoveSelectedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RemoveSelectedDescToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FirefoxViewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PlaymseMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents reeplayCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents PlaymouseMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents replayCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents plyallCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents PlayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents abowtMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents aboutMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OrderKyMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UnlckMenuItem1 As System.Windows.Forms.ToolStripMenuItem

@@ -26,19 +26,19 @@ Partial Class Form1
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.abowtMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.aboutMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.OrderKyMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.UnlckMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.AdItemToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RamvSelectedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AddItemToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RemoveSelectedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
         Me.EdtSelectedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FindToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FnToolStripMenuItem = New System.Windows.Forms.ToolStripTextBox()
-        Me.RmoveSelectedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RemoveSelectedDescToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PreviewMenu = New System.Windows.Forms.ToolStripMenuItem()
         Me.IEshllMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FirefoxViewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -66,17 +66,17 @@ Partial Class Form1
         Me.RemToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.descListBox = New System.Windows.Forms.ListBox()
         Me.descripContextMenuStrip = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.adlnkmowseMenu = New System.Windows.Forms.ToolStripMenuItem()
-        Me.edtdescmoseMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.adlnkmouseMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.edtdescmouseMenu = New System.Windows.Forms.ToolStripMenuItem()
         Me.IEViewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PlaymseMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RamovSlectedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PlaymouseMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RemovemouseMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.scrnTimer = New System.Windows.Forms.Timer(Me.components)
         Me.scrnTxt = New System.Windows.Forms.TextBox()
         Me.yStrtTextBox = New System.Windows.Forms.TextBox()
         Me.xStrtTextBox = New System.Windows.Forms.TextBox()
-        Me.lodeTimer = New System.Windows.Forms.Timer(Me.components)
-        Me.lodeTxt = New System.Windows.Forms.TextBox()
+        Me.loadTimer = New System.Windows.Forms.Timer(Me.components)
+        Me.loadTxt = New System.Windows.Forms.TextBox()
         Me.dlyTextBox = New System.Windows.Forms.TextBox()
         Me.mvdCheckBox = New System.Windows.Forms.CheckBox()
         Me.secsListBox = New System.Windows.Forms.ListBox()
@@ -102,7 +102,7 @@ Partial Class Form1
         Me.List2 = New System.Windows.Forms.ListBox()
         Me.List3 = New System.Windows.Forms.ListBox()
         Me.Button2 = New System.Windows.Forms.Button()
-        Me.reeplayCheckBox = New System.Windows.Forms.CheckBox()
+        Me.replayCheckBox = New System.Windows.Forms.CheckBox()
         Me.plyallCheckBox = New System.Windows.Forms.CheckBox()
         Me.Button3 = New System.Windows.Forms.Button()
         Me.cntfoxTextBox = New System.Windows.Forms.TextBox()
@@ -110,8 +110,8 @@ Partial Class Form1
         Me.ListBox2 = New System.Windows.Forms.ListBox()
         Me.ListBox3 = New System.Windows.Forms.ListBox()
         Me.Button4 = New System.Windows.Forms.Button()
-        Me.rapeteTimer = New System.Windows.Forms.Timer(Me.components)
-        Me.rapeteTxt = New System.Windows.Forms.TextBox()
+        Me.repeatTimer = New System.Windows.Forms.Timer(Me.components)
+        Me.repeatTxt = New System.Windows.Forms.TextBox()
         Me.hwndTextBox = New System.Windows.Forms.TextBox()
         Me.ipaddrssTextBox = New System.Windows.Forms.TextBox()
         Me.localregval = New System.Windows.Forms.TextBox()
@@ -139,16 +139,16 @@ Partial Class Form1
         '
         'ToolStripMenuItem4
         '
-        Me.ToolStripMenuItem4.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.abowtMenuItem1, Me.HelpMenuItem1, Me.OrderKyMenuItem1, Me.UnlckMenuItem1, Me.ExitToolStripMenuItem})
+        Me.ToolStripMenuItem4.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.aboutMenuItem1, Me.HelpMenuItem1, Me.OrderKyMenuItem1, Me.UnlckMenuItem1, Me.ExitToolStripMenuItem})
         Me.ToolStripMenuItem4.Name = "ToolStripMenuItem4"
         Me.ToolStripMenuItem4.Size = New System.Drawing.Size(43, 20)
         Me.ToolStripMenuItem4.Text = "Start"
         '
-        'abowtMenuItem1
+        'aboutMenuItem1
         '
-        Me.abowtMenuItem1.Name = "abowtMenuItem1"
-        Me.abowtMenuItem1.Size = New System.Drawing.Size(126, 22)
-        Me.abowtMenuItem1.Text = "About"
+        Me.aboutMenuItem1.Name = "aboutMenuItem1"
+        Me.aboutMenuItem1.Size = New System.Drawing.Size(126, 22)
+        Me.aboutMenuItem1.Text = "About"
         '
         'HelpMenuItem1
         '
@@ -176,27 +176,27 @@ Partial Class Form1
         '
         'ToolStripMenuItem2
         '
-        Me.ToolStripMenuItem2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AdItemToolStripMenuItem, Me.RamvSelectedToolStripMenuItem})
+        Me.ToolStripMenuItem2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AddItemToolStripMenuItem, Me.RemoveSelectedToolStripMenuItem})
         Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
         Me.ToolStripMenuItem2.Size = New System.Drawing.Size(67, 20)
         Me.ToolStripMenuItem2.Text = "Links List"
         '
-        'AdItemToolStripMenuItem
+        'AddItemToolStripMenuItem
         '
-        Me.AdItemToolStripMenuItem.Name = "AdItemToolStripMenuItem"
-        Me.AdItemToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.A), System.Windows.Forms.Keys)
-        Me.AdItemToolStripMenuItem.Size = New System.Drawing.Size(164, 22)
-        Me.AdItemToolStripMenuItem.Text = "Add Link"
+        Me.AddItemToolStripMenuItem.Name = "AddItemToolStripMenuItem"
+        Me.AddItemToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.A), System.Windows.Forms.Keys)
+        Me.AddItemToolStripMenuItem.Size = New System.Drawing.Size(164, 22)
+        Me.AddItemToolStripMenuItem.Text = "Add Link"
         '
-        'RamvSelectedToolStripMenuItem
+        'RemoveSelectedToolStripMenuItem
         '
-        Me.RamvSelectedToolStripMenuItem.Name = "RamvSelectedToolStripMenuItem"
-        Me.RamvSelectedToolStripMenuItem.Size = New System.Drawing.Size(164, 22)
-        Me.RamvSelectedToolStripMenuItem.Text = "Remove Selected"
+        Me.RemoveSelectedToolStripMenuItem.Name = "RemoveSelectedToolStripMenuItem"
+        Me.RemoveSelectedToolStripMenuItem.Size = New System.Drawing.Size(164, 22)
+        Me.RemoveSelectedToolStripMenuItem.Text = "Remove Selected"
         '
         'ToolStripMenuItem3
         '
-        Me.ToolStripMenuItem3.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EdtSelectedToolStripMenuItem, Me.FindToolStripMenuItem, Me.RmoveSelectedToolStripMenuItem})
+        Me.ToolStripMenuItem3.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EdtSelectedToolStripMenuItem, Me.FindToolStripMenuItem, Me.RemoveSelectedDescToolStripMenuItem})
         Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
         Me.ToolStripMenuItem3.Size = New System.Drawing.Size(100, 20)
         Me.ToolStripMenuItem3.Text = "Description List"
@@ -219,11 +219,11 @@ Partial Class Form1
         Me.FnToolStripMenuItem.Name = "FnToolStripMenuItem"
         Me.FnToolStripMenuItem.Size = New System.Drawing.Size(152, 23)
         '
-        'RmoveSelectedToolStripMenuItem
+        'RemoveSelectedDescToolStripMenuItem
         '
-        Me.RmoveSelectedToolStripMenuItem.Name = "RmoveSelectedToolStripMenuItem"
-        Me.RmoveSelectedToolStripMenuItem.Size = New System.Drawing.Size(164, 22)
-        Me.RmoveSelectedToolStripMenuItem.Text = "Remove Selected"
+        Me.RemoveSelectedDescToolStripMenuItem.Name = "RemoveSelectedDescToolStripMenuItem"
+        Me.RemoveSelectedDescToolStripMenuItem.Size = New System.Drawing.Size(164, 22)
+        Me.RemoveSelectedDescToolStripMenuItem.Text = "Remove Selected"
         '
         'PreviewMenu
         '
@@ -415,21 +415,21 @@ Partial Class Form1
         '
         'descripContextMenuStrip
         '
-        Me.descripContextMenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.adlnkmowseMenu, Me.edtdescmoseMenu, Me.IEViewToolStripMenuItem, Me.PlaymseMenuItem, Me.RamovSlectedToolStripMenuItem})
+        Me.descripContextMenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.adlnkmouseMenu, Me.edtdescmouseMenu, Me.IEViewToolStripMenuItem, Me.PlaymouseMenuItem, Me.RemovemouseMenuItem})
         Me.descripContextMenuStrip.Name = "ContextMenuStrip1"
         Me.descripContextMenuStrip.Size = New System.Drawing.Size(165, 114)
         '
-        'adlnkmowseMenu
+        'adlnkmouseMenu
         '
-        Me.adlnkmowseMenu.Name = "adlnkmowseMenu"
-        Me.adlnkmowseMenu.Size = New System.Drawing.Size(164, 22)
-        Me.adlnkmowseMenu.Text = "Add Link"
+        Me.adlnkmouseMenu.Name = "adlnkmouseMenu"
+        Me.adlnkmouseMenu.Size = New System.Drawing.Size(164, 22)
+        Me.adlnkmouseMenu.Text = "Add Link"
         '
-        'edtdescmoseMenu
+        'edtdescmouseMenu
         '
-        Me.edtdescmoseMenu.Name = "edtdescmoseMenu"
-        Me.edtdescmoseMenu.Size = New System.Drawing.Size(164, 22)
-        Me.edtdescmoseMenu.Text = "Edit"
+        Me.edtdescmouseMenu.Name = "edtdescmouseMenu"
+        Me.edtdescmouseMenu.Size = New System.Drawing.Size(164, 22)
+        Me.edtdescmouseMenu.Text = "Edit"
         '
         'IEViewToolStripMenuItem
         '
@@ -437,17 +437,17 @@ Partial Class Form1
         Me.IEViewToolStripMenuItem.Size = New System.Drawing.Size(164, 22)
         Me.IEViewToolStripMenuItem.Text = "Explorer View"
         '
-        'PlaymseMenuItem
+        'PlaymouseMenuItem
         '
-        Me.PlaymseMenuItem.Name = "PlaymseMenuItem"
-        Me.PlaymseMenuItem.Size = New System.Drawing.Size(164, 22)
-        Me.PlaymseMenuItem.Text = "Play"
+        Me.PlaymouseMenuItem.Name = "PlaymouseMenuItem"
+        Me.PlaymouseMenuItem.Size = New System.Drawing.Size(164, 22)
+        Me.PlaymouseMenuItem.Text = "Play"
         '
-        'RamovSlectedToolStripMenuItem
+        'RemovemouseMenuItem
         '
-        Me.RamovSlectedToolStripMenuItem.Name = "RamovSlectedToolStripMenuItem"
-        Me.RamovSlectedToolStripMenuItem.Size = New System.Drawing.Size(164, 22)
-        Me.RamovSlectedToolStripMenuItem.Text = "Remove Selected"
+        Me.RemovemouseMenuItem.Name = "RemovemouseMenuItem"
+        Me.RemovemouseMenuItem.Size = New System.Drawing.Size(164, 22)
+        Me.RemovemouseMenuItem.Text = "Remove Selected"
         '
         'scrnTimer
         '
@@ -483,20 +483,20 @@ Partial Class Form1
         Me.xStrtTextBox.Text = "0"
         Me.xStrtTextBox.Visible = False
         '
-        'lodeTimer
+        'loadTimer
         '
-        Me.lodeTimer.Enabled = True
-        Me.lodeTimer.Interval = 1000
+        Me.loadTimer.Enabled = True
+        Me.loadTimer.Interval = 1000
         '
-        'lodeTxt
+        'loadTxt
         '
-        Me.lodeTxt.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.lodeTxt.Location = New System.Drawing.Point(925, 0)
-        Me.lodeTxt.Name = "lodeTxt"
-        Me.lodeTxt.Size = New System.Drawing.Size(25, 20)
-        Me.lodeTxt.TabIndex = 93
-        Me.lodeTxt.Text = "0"
-        Me.lodeTxt.Visible = False
+        Me.loadTxt.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.loadTxt.Location = New System.Drawing.Point(925, 0)
+        Me.loadTxt.Name = "loadTxt"
+        Me.loadTxt.Size = New System.Drawing.Size(25, 20)
+        Me.loadTxt.TabIndex = 93
+        Me.loadTxt.Text = "0"
+        Me.loadTxt.Visible = False
         '
         'dlyTextBox
         '
@@ -748,16 +748,16 @@ Partial Class Form1
         Me.Button2.UseVisualStyleBackColor = True
         Me.Button2.Visible = False
         '
-        'reeplayCheckBox
+        'replayCheckBox
         '
-        Me.reeplayCheckBox.AutoSize = True
-        Me.reeplayCheckBox.Location = New System.Drawing.Point(525, 7)
-        Me.reeplayCheckBox.Name = "reeplayCheckBox"
-        Me.reeplayCheckBox.Size = New System.Drawing.Size(59, 17)
-        Me.reeplayCheckBox.TabIndex = 118
-        Me.reeplayCheckBox.Text = "Replay"
-        Me.reeplayCheckBox.UseVisualStyleBackColor = True
-        Me.reeplayCheckBox.Visible = False
+        Me.replayCheckBox.AutoSize = True
+        Me.replayCheckBox.Location = New System.Drawing.Point(525, 7)
+        Me.replayCheckBox.Name = "replayCheckBox"
+        Me.replayCheckBox.Size = New System.Drawing.Size(59, 17)
+        Me.replayCheckBox.TabIndex = 118
+        Me.replayCheckBox.Text = "Replay"
+        Me.replayCheckBox.UseVisualStyleBackColor = True
+        Me.replayCheckBox.Visible = False
         '
         'plyallCheckBox
         '
@@ -826,19 +826,19 @@ Partial Class Form1
         Me.Button4.UseVisualStyleBackColor = True
         Me.Button4.Visible = False
         '
-        'rapeteTimer
+        'repeatTimer
         '
-        Me.rapeteTimer.Interval = 1000
+        Me.repeatTimer.Interval = 1000
         '
-        'rapeteTxt
+        'repeatTxt
         '
-        Me.rapeteTxt.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.rapeteTxt.Location = New System.Drawing.Point(1228, 4)
-        Me.rapeteTxt.Name = "rapeteTxt"
-        Me.rapeteTxt.Size = New System.Drawing.Size(45, 20)
-        Me.rapeteTxt.TabIndex = 127
-        Me.rapeteTxt.Text = "0"
-        Me.rapeteTxt.Visible = False
+        Me.repeatTxt.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.repeatTxt.Location = New System.Drawing.Point(1228, 4)
+        Me.repeatTxt.Name = "repeatTxt"
+        Me.repeatTxt.Size = New System.Drawing.Size(45, 20)
+        Me.repeatTxt.TabIndex = 127
+        Me.repeatTxt.Text = "0"
+        Me.repeatTxt.Visible = False
         '
         'hwndTextBox
         '
@@ -917,13 +917,13 @@ Partial Class Form1
         Me.Controls.Add(Me.localregval)
         Me.Controls.Add(Me.ipaddrssTextBox)
         Me.Controls.Add(Me.hwndTextBox)
-        Me.Controls.Add(Me.rapeteTxt)
+        Me.Controls.Add(Me.repeatTxt)
         Me.Controls.Add(Me.Button4)
         Me.Controls.Add(Me.cntidsTextBox)
         Me.Controls.Add(Me.cntfoxTextBox)
         Me.Controls.Add(Me.Button3)
         Me.Controls.Add(Me.plyallCheckBox)
-        Me.Controls.Add(Me.reeplayCheckBox)
+        Me.Controls.Add(Me.replayCheckBox)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.secsTextBox)
@@ -935,7 +935,7 @@ Partial Class Form1
         Me.Controls.Add(Me.cntListBox)
         Me.Controls.Add(Me.secsListBox)
         Me.Controls.Add(Me.hrsButton)
-        Me.Controls.Add(Me.lodeTxt)
+        Me.Controls.Add(Me.loadTxt)
         Me.Controls.Add(Me.mvdCheckBox)
         Me.Controls.Add(Me.paidBox)
         Me.Controls.Add(Me.xStrtTextBox)

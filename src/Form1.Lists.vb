@@ -98,7 +98,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Only one adlink form may be open. It is found by its Name.
     ''' </summary>
-    Private Sub AddIT(ByVal sender As Object, ByVal e As System.EventArgs) Handles AdItemToolStripMenuItem.Click
+    Private Sub AddIT(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddItemToolStripMenuItem.Click
         Dim frmitem As FormCollection = Application.OpenForms()
         Dim fr As Form
 
@@ -143,7 +143,7 @@ Partial Public Class Form1
     ''' All six list boxes hold one row per link at the same index. Removal must hit every box at
     ''' one index to keep them aligned.
     ''' </summary>
-    Private Sub RemoveSelected(ByVal sender As Object, ByVal e As System.EventArgs) Handles RamvSelectedToolStripMenuItem.Click, RamovSlectedToolStripMenuItem.Click, RmoveSelectedToolStripMenuItem.Click
+    Private Sub RemoveSelected(ByVal sender As Object, ByVal e As System.EventArgs) Handles RemoveSelectedToolStripMenuItem.Click, RemovemouseMenuItem.Click, RemoveSelectedDescToolStripMenuItem.Click
         If paidBox.CheckState = CheckState.Unchecked Then
             Dim prmt As String
             Dim hdr As String
@@ -384,7 +384,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub AddLink(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddLiToolStripMenuItem.Click, adlnkmowseMenu.Click
+    Private Sub AddLink(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddLiToolStripMenuItem.Click, adlnkmouseMenu.Click
         Dim frmitem As FormCollection = Application.OpenForms()
         Dim fr As Form
         For Each fr In frmitem
@@ -450,7 +450,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub playselectedinfirefox(ByVal sender As Object, ByVal e As System.EventArgs) Handles PreviewToolStripMenuItem1.Click, PlayToolStripMenuItem.Click, PlaymseMenuItem.Click, FirefoxViewToolStripMenuItem.Click
+    Private Sub playselectedinfirefox(ByVal sender As Object, ByVal e As System.EventArgs) Handles PreviewToolStripMenuItem1.Click, PlayToolStripMenuItem.Click, PlaymouseMenuItem.Click, FirefoxViewToolStripMenuItem.Click
         ' wnvrsn must be "32" or "64". Any other value skips the Firefox check here, and no
         ' browser is launched below.
         If wnvrsn.Text = "32".ToString Then
@@ -468,12 +468,12 @@ Partial Public Class Form1
             End If
         End If
 
-        ' The replay and play-all checks apply only while rapeteTimer is running.
-        If reeplayCheckBox.CheckState = CheckState.Checked And rapeteTimer.Enabled = True Then
+        ' The replay and play-all checks apply only while repeatTimer is running.
+        If replayCheckBox.CheckState = CheckState.Checked And repeatTimer.Enabled = True Then
             MsgBox("Replay checkbox must be unchecked to continue.")
             Exit Sub
         End If
-        If plyallCheckBox.CheckState = CheckState.Checked And rapeteTimer.Enabled = True Then
+        If plyallCheckBox.CheckState = CheckState.Checked And repeatTimer.Enabled = True Then
             MsgBox("Play all checkbox must be unchecked to continue.")
             Exit Sub
         End If
@@ -542,7 +542,7 @@ Partial Public Class Form1
         secfrm.Show()
         secfrm.TextBox1.Text = descListBox.Items(inden)
     End Sub
-    Private Sub editdescr(ByVal sender As Object, ByVal e As System.EventArgs) Handles edtdescmoseMenu.Click
+    Private Sub editdescr(ByVal sender As Object, ByVal e As System.EventArgs) Handles edtdescmouseMenu.Click
         If descListBox.SelectedIndex = -1 Then
             MsgBox("Description not selected", MsgBoxStyle.Exclamation)
             Exit Sub
@@ -555,23 +555,23 @@ Partial Public Class Form1
         secfrm.TextBox1.Text = descListBox.Items(inden)
 
     End Sub
-    Private Sub lodeTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lodeTimer.Tick
-        Dim laztxt As String = lodeTxt.Text
+    Private Sub loadTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles loadTimer.Tick
+        Dim laztxt As String = loadTxt.Text
         Dim ntim As Integer = CInt(laztxt)
-        lodeTxt.Text = (ntim + 1)
+        loadTxt.Text = (ntim + 1)
 
     End Sub
     ''' <summary>
-    ''' lodeTimer is a start delay. On its third tick it hands over to Timer1 and stops itself.
+    ''' loadTimer is a start delay. On its third tick it hands over to Timer1 and stops itself.
     ''' </summary>
-    Private Sub lodeTxt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lodeTxt.TextChanged
-        Dim laztxt As String = lodeTxt.Text
+    Private Sub loadTxt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles loadTxt.TextChanged
+        Dim laztxt As String = loadTxt.Text
         Dim ntim As Integer = CInt(laztxt)
         If ntim = 3 Then
             Timer1.Enabled = True
             Timer1.Start()
-            lodeTimer.Stop()
-            lodeTimer.Enabled = False
+            loadTimer.Stop()
+            loadTimer.Enabled = False
         End If
     End Sub
     Private Sub dlyTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dlyTextBox.TextChanged

@@ -25,7 +25,7 @@ Partial Public Class Form1
         openpage(MyFile)
 
     End Sub
-    Private Sub AboutMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles abowtMenuItem1.Click
+    Private Sub AboutMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles aboutMenuItem1.Click
         Dim ab As New AboutBox1
         ab.Show()
     End Sub
@@ -34,26 +34,26 @@ Partial Public Class Form1
         Me.Close()
     End Sub
 #End Region
-    Private Sub reeplayCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles reeplayCheckBox.CheckedChanged
-        If reeplayCheckBox.CheckState = CheckState.Checked Then
+    Private Sub replayCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles replayCheckBox.CheckedChanged
+        If replayCheckBox.CheckState = CheckState.Checked Then
             plyallCheckBox.CheckState = CheckState.Unchecked
         End If
-        If reeplayCheckBox.CheckState = CheckState.Unchecked And
-            rapeteTimer.Enabled = True Then
-            rapeteTimer.Enabled = False
-            rapeteTimer.Stop()
-            rapeteTxt.Text = CStr("0").ToString
+        If replayCheckBox.CheckState = CheckState.Unchecked And
+            repeatTimer.Enabled = True Then
+            repeatTimer.Enabled = False
+            repeatTimer.Stop()
+            repeatTxt.Text = CStr("0").ToString
         End If
     End Sub
     Private Sub plyallCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles plyallCheckBox.CheckedChanged
         If plyallCheckBox.CheckState = CheckState.Checked Then
-            reeplayCheckBox.CheckState = CheckState.Unchecked
+            replayCheckBox.CheckState = CheckState.Unchecked
         End If
         If plyallCheckBox.CheckState = CheckState.Unchecked And
-            rapeteTimer.Enabled = True Then
-            rapeteTimer.Enabled = False
-            rapeteTimer.Stop()
-            rapeteTxt.Text = CStr("0").ToString
+            repeatTimer.Enabled = True Then
+            repeatTimer.Enabled = False
+            repeatTimer.Stop()
+            repeatTxt.Text = CStr("0").ToString
         End If
     End Sub
     Private Sub SignalBrowserWindow()
@@ -145,18 +145,18 @@ Partial Public Class Form1
         refreshlist()
 
         If plyallCheckBox.CheckState = CheckState.Checked Then
-            If rapeteTimer.Enabled = False Then
-                rapeteTimer.Enabled = True
-                rapeteTimer.Start()
-                rapeteTxt.Text = CStr("0").ToString
+            If repeatTimer.Enabled = False Then
+                repeatTimer.Enabled = True
+                repeatTimer.Start()
+                repeatTxt.Text = CStr("0").ToString
             End If
         End If
 
-        If reeplayCheckBox.CheckState = CheckState.Checked Then
-            If rapeteTimer.Enabled = False Then
-                rapeteTimer.Enabled = True
-                rapeteTimer.Start()
-                rapeteTxt.Text = CStr("0").ToString
+        If replayCheckBox.CheckState = CheckState.Checked Then
+            If repeatTimer.Enabled = False Then
+                repeatTimer.Enabled = True
+                repeatTimer.Start()
+                repeatTxt.Text = CStr("0").ToString
             End If
         End If
 
@@ -168,7 +168,7 @@ Partial Public Class Form1
 
             SendMessage(CType(myhwnd, System.IntPtr), 2, 61536, 0)
 
-            rapeteTxt.Text = CStr("0").ToString
+            repeatTxt.Text = CStr("0").ToString
 
         End If
 
@@ -251,18 +251,18 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub rapeteTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rapeteTxt.TextChanged
-        If lodeTimer.Enabled Then Exit Sub
+    Private Sub repeatTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles repeatTxt.TextChanged
+        If loadTimer.Enabled Then Exit Sub
 
         'create a variable of the timer text
-        Dim sCONTENT As String = CStr(rapeteTxt.Text)
+        Dim sCONTENT As String = CStr(repeatTxt.Text)
         Dim rapete As Integer = CType(sCONTENT, Integer)
 
-        rapeteTxt.Text = rapete.ToString
+        repeatTxt.Text = rapete.ToString
 
         'listbox compare secslistbox and reapete
         Dim ch As Integer = linksListBox.SelectedIndex
-        If rapeteTxt.Text.ToString = secsListBox.Items.Item(ch).ToString _
+        If repeatTxt.Text.ToString = secsListBox.Items.Item(ch).ToString _
             And
             linksListBox.SelectedIndex + 1 = linksListBox.Items.Count Then
             'End of the line of plays
@@ -271,29 +271,29 @@ Partial Public Class Form1
 
             SendMessage(CType(hndiqt, System.IntPtr), 2, 61536, 0)
 
-            rapeteTxt.Text = CStr("0").ToString
-            rapeteTimer.Stop()
-            rapeteTimer.Enabled = False
+            repeatTxt.Text = CStr("0").ToString
+            repeatTimer.Stop()
+            repeatTimer.Enabled = False
 
             MsgBox("End of list reached.")
 
             Exit Sub
         End If
-        If rapeteTxt.Text.ToString = secsListBox.Items.Item(ch).ToString _
+        If repeatTxt.Text.ToString = secsListBox.Items.Item(ch).ToString _
             And
-            reeplayCheckBox.CheckState = CheckState.Checked Then
+            replayCheckBox.CheckState = CheckState.Checked Then
             Dim hndiqt As Integer = CType(hwndTextBox.Text, Integer)
             SendMessage(CType(hndiqt, System.IntPtr), 2, 61536, 0)
-            rapeteTxt.Text = CStr("0").ToString
-            rapeteTimer.Stop()
-            rapeteTimer.Enabled = False
+            repeatTxt.Text = CStr("0").ToString
+            repeatTimer.Stop()
+            repeatTimer.Enabled = False
 
             Threading.Thread.Sleep(3000)
             PreviewToolStripMenuItem1.PerformClick()
             Exit Sub
         End If
 
-        If rapeteTxt.Text.ToString = secsListBox.Items.Item(ch).ToString _
+        If repeatTxt.Text.ToString = secsListBox.Items.Item(ch).ToString _
             And
             plyallCheckBox.CheckState = CheckState.Checked Then
 
@@ -302,44 +302,44 @@ Partial Public Class Form1
 
             SendMessage(CType(hndiqt, System.IntPtr), 2, 61536, 0)
 
-            rapeteTxt.Text = "0".ToString
+            repeatTxt.Text = "0".ToString
 
-            rapeteTimer.Stop()
-            rapeteTimer.Enabled = False
+            repeatTimer.Stop()
+            repeatTimer.Enabled = False
 
             Threading.Thread.Sleep(3000)
             PreviewToolStripMenuItem1.PerformClick()
 
         End If
 
-        If rapeteTxt.Text.ToString = secsListBox.Items.Item(ch).ToString _
+        If repeatTxt.Text.ToString = secsListBox.Items.Item(ch).ToString _
             And
-            rapeteTimer.Enabled = True And
-            reeplayCheckBox.CheckState = CheckState.Unchecked Then
+            repeatTimer.Enabled = True And
+            replayCheckBox.CheckState = CheckState.Unchecked Then
             Dim hndiqt As Integer = CType(hwndTextBox.Text, Integer)
-            rapeteTimer.Stop()
-            rapeteTimer.Enabled = False
-            rapeteTxt.Text = CStr("0").ToString
+            repeatTimer.Stop()
+            repeatTimer.Enabled = False
+            repeatTxt.Text = CStr("0").ToString
 
             SendMessage(CType(hndiqt, System.IntPtr), 2, 61536, 0)
         End If
 
-        If rapeteTxt.Text.ToString = secsListBox.Items.Item(ch).ToString _
+        If repeatTxt.Text.ToString = secsListBox.Items.Item(ch).ToString _
             And
-            rapeteTimer.Enabled = True And
+            repeatTimer.Enabled = True And
             plyallCheckBox.CheckState = CheckState.Unchecked Then
             Dim hndiqt As Integer = CType(hwndTextBox.Text, Integer)
-            rapeteTimer.Stop()
-            rapeteTimer.Enabled = False
-            rapeteTxt.Text = CStr("0").ToString
+            repeatTimer.Stop()
+            repeatTimer.Enabled = False
+            repeatTxt.Text = CStr("0").ToString
             SendMessage(CType(hndiqt, System.IntPtr), 2, 61536, 0)
         End If
     End Sub
-    Private Sub rapeteTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rapeteTimer.Tick
-        Dim sCONTENT As String = CStr(rapeteTxt.Text)
+    Private Sub repeatTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles repeatTimer.Tick
+        Dim sCONTENT As String = CStr(repeatTxt.Text)
         Dim rapete As Integer = CType(sCONTENT, Integer)
         Dim caravel As Integer = rapete + 1
-        rapeteTxt.Text = CType(caravel, String)
+        repeatTxt.Text = CType(caravel, String)
     End Sub
 
 #Region "Secure"
@@ -362,9 +362,9 @@ Partial Public Class Form1
 
     Private Sub rplyCombobox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rplyCombobox.SelectedIndexChanged
         If rplyCombobox.Text = CStr("On").ToString Then
-            reeplayCheckBox.CheckState = CheckState.Checked
+            replayCheckBox.CheckState = CheckState.Checked
         ElseIf rplyCombobox.Text = CStr("Off").ToString Then
-            reeplayCheckBox.CheckState = CheckState.Unchecked
+            replayCheckBox.CheckState = CheckState.Unchecked
 
         End If
     End Sub

@@ -9,8 +9,8 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents Button4 As System.Windows.Forms.Button
-    Friend WithEvents rapeteTimer As System.Windows.Forms.Timer
-    Friend WithEvents rapeteTxt As System.Windows.Forms.TextBox
+    Friend WithEvents repeatTimer As System.Windows.Forms.Timer
+    Friend WithEvents repeatTxt As System.Windows.Forms.TextBox
     Friend WithEvents hwndTextBox As System.Windows.Forms.TextBox
     Friend WithEvents ipaddrssTextBox As System.Windows.Forms.TextBox
     Friend WithEvents localregval As System.Windows.Forms.TextBox
@@ -461,7 +461,7 @@ L0:
             strmrd.Close()
         End If
     End Sub
-    Public Sub lodehours() Handles hrsButton.Click
+    Public Sub loadhours() Handles hrsButton.Click
 
         Dim hpth As String = "C:\Program Files\Christmas Link Player\".ToString
         If wnvrsn.Text.ToString = "64".ToString Then
@@ -580,7 +580,7 @@ L0:
         MsgBox("Web1")
     End Sub
     Private Sub txtTime_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtTime.TextChanged
-        If lodeTimer.Enabled = True Then Exit Sub
+        If loadTimer.Enabled = True Then Exit Sub
         Dim lnk2 As String
         Dim time31 As String = txtTime.Text
         lnk2 = "http://www.vendor.example/ChristmasLinkPlayer.html"

@@ -25,9 +25,9 @@ Partial Class preview
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(preview))
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.clozToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.StartToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PauseMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ClozeMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CloseMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Web1 = New System.Windows.Forms.WebBrowser()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.txtTime = New System.Windows.Forms.TextBox()
@@ -42,21 +42,21 @@ Partial Class preview
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.clozToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.StartToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(827, 24)
         Me.MenuStrip1.TabIndex = 1
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'clozToolStripMenuItem
+        'StartToolStripMenuItem
         '
-        Me.clozToolStripMenuItem.BackColor = System.Drawing.SystemColors.ButtonFace
-        Me.clozToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PauseMenuItem, Me.ClozeMenuItem})
-        Me.clozToolStripMenuItem.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
-        Me.clozToolStripMenuItem.Name = "clozToolStripMenuItem"
-        Me.clozToolStripMenuItem.Size = New System.Drawing.Size(43, 20)
-        Me.clozToolStripMenuItem.Text = "Start"
+        Me.StartToolStripMenuItem.BackColor = System.Drawing.SystemColors.ButtonFace
+        Me.StartToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PauseMenuItem, Me.CloseMenuItem})
+        Me.StartToolStripMenuItem.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.StartToolStripMenuItem.Name = "StartToolStripMenuItem"
+        Me.StartToolStripMenuItem.Size = New System.Drawing.Size(43, 20)
+        Me.StartToolStripMenuItem.Text = "Start"
         '
         'PauseMenuItem
         '
@@ -64,11 +64,11 @@ Partial Class preview
         Me.PauseMenuItem.Size = New System.Drawing.Size(105, 22)
         Me.PauseMenuItem.Text = "Pause"
         '
-        'ClozeMenuItem
+        'CloseMenuItem
         '
-        Me.ClozeMenuItem.Name = "ClozeMenuItem"
-        Me.ClozeMenuItem.Size = New System.Drawing.Size(105, 22)
-        Me.ClozeMenuItem.Text = "Exit"
+        Me.CloseMenuItem.Name = "CloseMenuItem"
+        Me.CloseMenuItem.Size = New System.Drawing.Size(105, 22)
+        Me.CloseMenuItem.Text = "Exit"
         '
         'Web1
         '
@@ -156,8 +156,8 @@ Partial Class preview
 
     End Sub
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents clozToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ClozeMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StartToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents txtTime As System.Windows.Forms.TextBox
     Friend WithEvents PauseMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -15,7 +15,7 @@ Public Class ListTests
     Public Sub GatedJobsAskForPurchaseWithoutALicence()
         Dim main = StartMain(First, Second)
         Dim question = "You must purchase Christmas Link Player" & vbCr & "online to access this feature. Continue without" & vbCr & "being to access this feature and other features?"
-        For Each item In {main.AdItemToolStripMenuItem, main.AddLiToolStripMenuItem, main.adlnkmowseMenu, main.RamvSelectedToolStripMenuItem, main.RamovSlectedToolStripMenuItem, main.RmoveSelectedToolStripMenuItem}
+        For Each item In {main.AddItemToolStripMenuItem, main.AddLiToolStripMenuItem, main.adlnkmouseMenu, main.RemoveSelectedToolStripMenuItem, main.RemovemouseMenuItem, main.RemoveSelectedDescToolStripMenuItem}
             Assert.Equal({question}, Boxes(AddressOf item.PerformClick, "Yes"))
             Assert.Equal({question}, Boxes(AddressOf item.PerformClick, "No"))
         Next
@@ -37,7 +37,7 @@ Public Class ListTests
         Dim page = server.Prefixes.First() & "youtube/watch?v=new"
         Dim main = StartMain(First, Second)
         main.paidBox.Checked = True
-        main.AdItemToolStripMenuItem.PerformClick()
+        main.AddItemToolStripMenuItem.PerformClick()
         Dim adder = Only(Of adlink)()
         For Each refused In {({"", "not a YouTube link"}), ({"http://127.0.0.1/other", "not a YouTube link"}), ({"ftp://youtube.com/x", "Not a valid link"}), ({First(0), "Link already exists in list."})}
             adder.TextBox1.Text = refused(0)
@@ -75,7 +75,7 @@ Public Class ListTests
         Assert.Equal({"3 secs", "4 secs", "1 mins 30 secs"}, Lines("hrmnsec.txt"))
         Assert.All(Columns(main), Sub(c) Assert.Equal(2, c.SelectedIndex))
         Assert.Empty(Application.OpenForms.OfType(Of adlink)())
-        main.AdItemToolStripMenuItem.PerformClick()
+        main.AddItemToolStripMenuItem.PerformClick()
         Assert.True(Only(Of adlink)().Visible)
     End Sub
 
@@ -85,7 +85,7 @@ Public Class ListTests
         Dim site = server.Prefixes.First()
         Dim main = StartMain(First, Second)
         main.paidBox.Checked = True
-        main.AdItemToolStripMenuItem.PerformClick()
+        main.AddItemToolStripMenuItem.PerformClick()
         Dim adder = Only(Of adlink)()
         ' No server on port 9, and a page with no title tag
         For Each page In {"http://127.0.0.1:9/youtube/watch?v=gone", site & "youtube/watch?v=none"}
@@ -111,11 +111,11 @@ Public Class ListTests
         Dim main = StartMain(First, Second, Third)
         main.paidBox.Checked = True
         main.linksListBox.SelectedIndex = -1
-        Assert.Equal({"Link not selected"}, Boxes(AddressOf main.RamvSelectedToolStripMenuItem.PerformClick))
+        Assert.Equal({"Link not selected"}, Boxes(AddressOf main.RemoveSelectedToolStripMenuItem.PerformClick))
         main.linksListBox.SelectedIndex = 1
-        Assert.Single(Boxes(AddressOf main.RmoveSelectedToolStripMenuItem.PerformClick, "No"))
+        Assert.Single(Boxes(AddressOf main.RemoveSelectedDescToolStripMenuItem.PerformClick, "No"))
         Assert.Equal(3, main.linksListBox.Items.Count)
-        Assert.Equal({"Are you sure you want to remove the selected link?"}, Boxes(AddressOf main.RamovSlectedToolStripMenuItem.PerformClick, "Yes"))
+        Assert.Equal({"Are you sure you want to remove the selected link?"}, Boxes(AddressOf main.RemovemouseMenuItem.PerformClick, "Yes"))
 
         Assert.All(Columns(main), Sub(c) Assert.Equal(2, c.Items.Count))
         Assert.Equal({First(0), Third(0)}, Lines("Links.txt"))
@@ -149,7 +149,7 @@ Public Class ListTests
         link.edtrButton.PerformClick()
         Assert.Equal({First(0), "https://www.youtube.com/watch?v=new"}, Lines("Links.txt"))
 
-        For Each item In {main.EdtSelectedToolStripMenuItem, main.edtdescmoseMenu}
+        For Each item In {main.EdtSelectedToolStripMenuItem, main.edtdescmouseMenu}
             main.linksListBox.SelectedIndex = 1
             item.PerformClick()
             Dim desc = Only(Of edtdesc)()

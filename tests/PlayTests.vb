@@ -18,7 +18,7 @@ Public Class PlayTests
     <Fact>
     Public Sub PlayFromEachMenuItemSendsTheSelectedLinkToFirefox()
         Dim main = StartMain(First, Invalid)
-        Dim items = {main.PreviewToolStripMenuItem1, main.PlayToolStripMenuItem, main.PlaymseMenuItem, main.FirefoxViewToolStripMenuItem}
+        Dim items = {main.PreviewToolStripMenuItem1, main.PlayToolStripMenuItem, main.PlaymouseMenuItem, main.FirefoxViewToolStripMenuItem}
         main.linksListBox.SelectedIndex = -1
         Assert.Equal(Enumerable.Repeat("Link not selected", 4), Boxes(Sub() Array.ForEach(items, Sub(i) i.PerformClick())))
         main.linksListBox.SelectedIndex = 1
@@ -35,7 +35,7 @@ Public Class PlayTests
     ''' <summary>The main window with its start delay over and the trial's counter, tried on its own, standing still.</summary>
     Private Shared Function StartHeld() As Form1
         Dim main = StartMain(First, Second)
-        main.lodeTxt.Text = "3"
+        main.loadTxt.Text = "3"
         main.Timer1.Stop()
         Return main
     End Function
@@ -49,7 +49,7 @@ Public Class PlayTests
         Assert.Equal({"https://www.youtube.com/v/aaa"}, Lines("firefox.log", 1))
         Assert.Equal({"Play all checkbox must be unchecked to continue."}, Boxes(AddressOf main.PlayToolStripMenuItem.PerformClick))
 
-        Assert.Equal({"End of list reached."}, PumpUntil(Function() Not main.rapeteTimer.Enabled))
+        Assert.Equal({"End of list reached."}, PumpUntil(Function() Not main.repeatTimer.Enabled))
         Assert.Equal({"https://www.youtube.com/v/aaa", "https://www.youtube.com/v/bbb"}, Lines("firefox.log", 2))
         Assert.Equal(1, main.linksListBox.SelectedIndex)
     End Sub
@@ -58,13 +58,13 @@ Public Class PlayTests
     Public Sub ReplayPlaysTheLinkAgainUntilSetOff()
         Dim main = StartHeld()
         main.rplyCombobox.SelectedIndex = main.rplyCombobox.Items.IndexOf("On")
-        Assert.True(main.reeplayCheckBox.Checked)
+        Assert.True(main.replayCheckBox.Checked)
         main.PlayToolStripMenuItem.PerformClick()
         Assert.Equal({"Replay checkbox must be unchecked to continue."}, Boxes(AddressOf main.PlayToolStripMenuItem.PerformClick))
 
         Assert.Empty(PumpUntil(Function() Lines("firefox.log").Length = 2))
         main.rplyCombobox.SelectedIndex = main.rplyCombobox.Items.IndexOf("Off")
-        Assert.False(main.rapeteTimer.Enabled)
+        Assert.False(main.repeatTimer.Enabled)
         Pump(4500)
         Assert.Equal({"https://www.youtube.com/v/aaa", "https://www.youtube.com/v/aaa"}, Lines("firefox.log"))
     End Sub
@@ -85,7 +85,7 @@ Public Class PlayTests
             Assert.Equal("Play", view.PauseMenuItem.Text)
             view.PauseMenuItem.PerformClick()
             Assert.Equal("Pause", view.PauseMenuItem.Text)
-            view.ClozeMenuItem.PerformClick()
+            view.CloseMenuItem.PerformClick()
             Assert.Empty(Application.OpenForms.OfType(Of preview)())
         Next
     End Sub

@@ -10,7 +10,7 @@ Public Class StartMenuTests
     <Fact>
     Public Sub AboutShowsTheProgramsDetails()
         Dim main = StartMain(First)
-        main.abowtMenuItem1.PerformClick()
+        main.aboutMenuItem1.PerformClick()
         Dim about = Only(Of AboutBox1)()
         Assert.Equal({"Christmas Link Player", "Version 1.0.0.0", "Copyright © Christmas Link Player 2026", "Christmas Link Player"},
                      {about.LabelProductName.Text, about.LabelVersion.Text, about.LabelCopyright.Text, about.LabelCompanyName.Text})
@@ -41,11 +41,11 @@ Public Class StartMenuTests
             unlock.Button1.PerformClick()
             Assert.Empty(Application.OpenForms.OfType(Of securer)())
 
-            main.lodeTxt.Text = "3" ' the start delay ends now
+            main.loadTxt.Text = "3" ' the start delay ends now
             Assert.Empty(Boxes(Sub() main.txtTime.Text = "5"))
             Assert.Equal("TESTKEY.txt", main.localregval.Text)
             Assert.False(main.paidBox.Checked)
-            Assert.Single(Boxes(AddressOf main.AdItemToolStripMenuItem.PerformClick, "Yes"))
+            Assert.Single(Boxes(AddressOf main.AddItemToolStripMenuItem.PerformClick, "Yes"))
         Finally
             Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("SOFTWARE\\Christmas Link Player\\Username", False)
         End Try
@@ -66,7 +66,7 @@ Public Class StartMenuTests
         Dim main = StartMain(First)
         Dim question = "No program key found! Are you sure you want to" & vbCr & "continue unregistered? You can register online instantly."
         Dim notice = "Christmas Link Player will terminate in 10 minutes after starting when Christmas Link Player is unregistered."
-        main.lodeTxt.Text = "3" ' the start delay ends now; the test drives the trial's counter
+        main.loadTxt.Text = "3" ' the start delay ends now; the test drives the trial's counter
         Assert.Equal({question, notice}, Boxes(Sub() main.txtTime.Text = "5", "Yes"))
         Assert.Single(Lines("browser.log", 1))
         main.txtTime.Text = "4"
@@ -104,7 +104,7 @@ Module TrialEnd
     Function Main() As Integer
         Dim window = Global.Christmas_Link_Player.My.MyProject.Forms.Form1
         window.Show()
-        window.lodeTxt.Text = "3"
+        window.loadTxt.Text = "3"
         window.txtTime.Text = "630"
         Return 1
     End Function
