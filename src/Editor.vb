@@ -29,7 +29,7 @@ Public Class Editor
         
         ' CInt throws on non-numeric text and RemoveAt throws if the index is outside the list.
         ' Removing and then inserting at the same index keeps the entry's position.
-        Form1.linksListBox.Items.RemoveAt(CInt(nmbrTextBox.Text.ToString))
+        Form1.linksListBox.Items.RemoveAt(CInt(nmbrTextBox.Text))
         Form1.linksListBox.Items.Insert(CInt(nmbrTextBox.Text), TextBox2.Text)
         Form1.savlst()
 

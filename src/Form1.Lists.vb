@@ -64,8 +64,7 @@ Partial Public Class Form1
     ''' the cursor on every second tick. CInt throws on empty or non-numeric text.
     ''' </summary>
     Private Sub positnTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles positnTextBox.TextChanged
-        Dim lodtxt As String = positnTextBox.Text
-        Dim val01 As Integer = CInt(lodtxt)
+        Dim val01 As Integer = CInt(positnTextBox.Text)
         If val01 = 1 Then
             Dim vartip As Point
             ' The cursor position is converted to form-client coordinates, so the values depend on
@@ -79,19 +78,14 @@ Partial Public Class Form1
         End If
         If val01 = 2 Then
             ' Resetting the text raises TextChanged again with 0, which matches neither branch.
-            positnTextBox.Text = "0".ToString
+            positnTextBox.Text = "0"
         End If
     End Sub
     Private Sub posTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles posTimer.Tick
-        Dim trtex As String = positnTextBox.Text
-        Dim trnum As Integer = CInt(trtex)
-
-        positnTextBox.Text = (trnum + 1)
+        positnTextBox.Text = (CInt(positnTextBox.Text) + 1)
     End Sub
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim laztxt As String = txtTime.Text
-        Dim ntim As Integer = CInt(laztxt)
-        txtTime.Text = (ntim + 1)
+        txtTime.Text = (CInt(txtTime.Text) + 1)
 
     End Sub
 
@@ -103,7 +97,7 @@ Partial Public Class Form1
         Dim fr As Form
 
         For Each fr In frmitem
-            If fr.Name = "adlink".ToString Then
+            If fr.Name = "adlink" Then
                 MsgBox("Add Link form is already open")
                 Exit Sub
             End If
@@ -165,16 +159,16 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        Dim anter1 As String
+        Dim rmvprmt As String
         Dim indxin As Integer
         Dim indxcnt As Integer
         Dim rmvhdr As String
         Dim rmvbtns As MsgBoxStyle
         Dim rmvrtrn As MsgBoxResult
-        anter1 = "Are you sure you want to remove the selected link?"
+        rmvprmt = "Are you sure you want to remove the selected link?"
         rmvhdr = "Remove selected link?"
         rmvbtns = vbYesNo
-        rmvrtrn = MsgBox(anter1, rmvbtns, rmvhdr)
+        rmvrtrn = MsgBox(rmvprmt, rmvbtns, rmvhdr)
         If rmvrtrn = vbNo Then
             Exit Sub
         End If
@@ -354,7 +348,7 @@ Partial Public Class Form1
         End If
         imvprvw = New preview()
         imvprvw.Show()
-        imvprvw.Web1.Navigate(pvldr1.ToString)
+        imvprvw.Web1.Navigate(pvldr1)
 
     End Sub
 
@@ -379,7 +373,7 @@ Partial Public Class Form1
         imvprvw = New preview()
         imvprvw.Show()
 
-        imvprvw.Web1.Navigate(pvldr1.ToString)
+        imvprvw.Web1.Navigate(pvldr1)
 
 
     End Sub
@@ -388,7 +382,7 @@ Partial Public Class Form1
         Dim frmitem As FormCollection = Application.OpenForms()
         Dim fr As Form
         For Each fr In frmitem
-            If fr.Name = "adlink".ToString Then
+            If fr.Name = "adlink" Then
                 MsgBox("Add Link form is already open")
                 Exit Sub
             End If
@@ -453,14 +447,14 @@ Partial Public Class Form1
     Private Sub playselectedinfirefox(ByVal sender As Object, ByVal e As System.EventArgs) Handles PreviewToolStripMenuItem1.Click, PlayToolStripMenuItem.Click, PlaymouseMenuItem.Click, FirefoxViewToolStripMenuItem.Click
         ' wnvrsn must be "32" or "64". Any other value skips the Firefox check here, and no
         ' browser is launched below.
-        If wnvrsn.Text = "32".ToString Then
+        If wnvrsn.Text = "32" Then
             Dim focsrch As Boolean = Directory.Exists("C:\Program Files\Mozilla Firefox")
             If focsrch = False Then
                 MsgBox("Mozilla Firefox not installed! You must " + vbCr + "install Mozilla Firefox with Adblock plus first!", MsgBoxStyle.Exclamation)
                 Exit Sub
             End If
         End If
-        If wnvrsn.Text = "64".ToString Then
+        If wnvrsn.Text = "64" Then
             Dim focsrch As Boolean = Directory.Exists("C:\Program Files (x86)\Mozilla Firefox")
             If focsrch = False Then
                 MsgBox("Mozilla Firefox not installed! You must " + vbCr + "install Mozilla Firefox with Adblock plus first!", MsgBoxStyle.Exclamation)
@@ -482,7 +476,7 @@ Partial Public Class Form1
         Dim pvw As Process
 
         For Each pvw In porcs
-            If pvw.ProcessName.ToString = "firefox".ToString Then
+            If pvw.ProcessName = "firefox" Then
                 Exit For
             End If
         Next
@@ -502,12 +496,12 @@ Partial Public Class Form1
             MsgBox("Not a valid link", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
-        If wnvrsn.Text = "32".ToString Then
+        If wnvrsn.Text = "32" Then
             ' Double quotes are stripped from the link so it cannot end the quoted argument early.
             prpstr = """C:\Program Files\Mozilla Firefox\firefox.exe"" """ + pvldr1.Replace("""", "") + """"
             Shell(prpstr, AppWinStyle.NormalFocus)
         End If
-        If wnvrsn.Text = "64".ToString Then
+        If wnvrsn.Text = "64" Then
             prpstr = """C:\Program Files (x86)\Mozilla Firefox\firefox.exe"" """ + pvldr1.Replace("""", "") + """"
             Shell(prpstr, AppWinStyle.NormalFocus)
         End If
@@ -556,18 +550,14 @@ Partial Public Class Form1
 
     End Sub
     Private Sub loadTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles loadTimer.Tick
-        Dim laztxt As String = loadTxt.Text
-        Dim ntim As Integer = CInt(laztxt)
-        loadTxt.Text = (ntim + 1)
+        loadTxt.Text = (CInt(loadTxt.Text) + 1)
 
     End Sub
     ''' <summary>
     ''' loadTimer is a start delay. On its third tick it hands over to Timer1 and stops itself.
     ''' </summary>
     Private Sub loadTxt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles loadTxt.TextChanged
-        Dim laztxt As String = loadTxt.Text
-        Dim ntim As Integer = CInt(laztxt)
-        If ntim = 3 Then
+        If CInt(loadTxt.Text) = 3 Then
             Timer1.Enabled = True
             Timer1.Start()
             loadTimer.Stop()

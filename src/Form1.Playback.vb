@@ -42,7 +42,7 @@ Partial Public Class Form1
             repeatTimer.Enabled = True Then
             repeatTimer.Enabled = False
             repeatTimer.Stop()
-            repeatTxt.Text = CStr("0").ToString
+            repeatTxt.Text = "0"
         End If
     End Sub
     Private Sub plyallCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles plyallCheckBox.CheckedChanged
@@ -53,7 +53,7 @@ Partial Public Class Form1
             repeatTimer.Enabled = True Then
             repeatTimer.Enabled = False
             repeatTimer.Stop()
-            repeatTxt.Text = CStr("0").ToString
+            repeatTxt.Text = "0"
         End If
     End Sub
     Private Sub SignalBrowserWindow()
@@ -80,22 +80,22 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        Dim cngster As String
+        Dim lnk As String
 
-        cngster = linksListBox.SelectedItem.ToString()
+        lnk = linksListBox.SelectedItem.ToString()
 
-        If cngster.Contains("watch?v=") Then
-            cngster = cngster.Replace("watch?v=", "v/")
+        If lnk.Contains("watch?v=") Then
+            lnk = lnk.Replace("watch?v=", "v/")
         End If
-        If Strings.Left(cngster, 3) <> "htt" Then
+        If Strings.Left(lnk, 3) <> "htt" Then
             MsgBox("Not a valid link", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
-        If wnvrsn.Text = CStr("32").ToString Then
-            Shell("C:\Program Files\Mozilla Firefox\firefox.exe " & Chr(34) & cngster.Replace(Chr(34), "%22") & Chr(34), AppWinStyle.NormalFocus)
+        If wnvrsn.Text = "32" Then
+            Shell("C:\Program Files\Mozilla Firefox\firefox.exe " & Chr(34) & lnk.Replace(Chr(34), "%22") & Chr(34), AppWinStyle.NormalFocus)
         End If
-        If wnvrsn.Text = CStr("64").ToString Then
-            Shell("C:\Program Files (x86)\Mozilla Firefox\firefox.exe " & Chr(34) & cngster.Replace(Chr(34), "%22") & Chr(34), AppWinStyle.NormalFocus)
+        If wnvrsn.Text = "64" Then
+            Shell("C:\Program Files (x86)\Mozilla Firefox\firefox.exe " & Chr(34) & lnk.Replace(Chr(34), "%22") & Chr(34), AppWinStyle.NormalFocus)
         End If
 
         Threading.Thread.Sleep(3000)
@@ -119,8 +119,8 @@ Partial Public Class Form1
         Threading.Thread.Sleep(5000)
         'click
 
-        mouse_event(2, 0, 0, 0, IntPtr.Zero)
-        mouse_event(4, 0, 0, 0, IntPtr.Zero)
+        mouse_event(preview.MOUSEEVENTF_LEFTDOWN, 0, 0, 0, IntPtr.Zero)
+        mouse_event(preview.MOUSEEVENTF_LEFTUP, 0, 0, 0, IntPtr.Zero)
 
         'middle
         cntrecy = cntrecy + 22
@@ -148,7 +148,7 @@ Partial Public Class Form1
             If repeatTimer.Enabled = False Then
                 repeatTimer.Enabled = True
                 repeatTimer.Start()
-                repeatTxt.Text = CStr("0").ToString
+                repeatTxt.Text = "0"
             End If
         End If
 
@@ -156,11 +156,11 @@ Partial Public Class Form1
             If repeatTimer.Enabled = False Then
                 repeatTimer.Enabled = True
                 repeatTimer.Start()
-                repeatTxt.Text = CStr("0").ToString
+                repeatTxt.Text = "0"
             End If
         End If
 
-        txtTime.Text = CStr("0").ToString
+        txtTime.Text = "0"
 
         Dim i As Integer = CInt(cntfoxTextBox.Text)
 
@@ -168,7 +168,7 @@ Partial Public Class Form1
 
             SendMessage(CType(myhwnd, System.IntPtr), 2, 61536, 0)
 
-            repeatTxt.Text = CStr("0").ToString
+            repeatTxt.Text = "0"
 
         End If
 
@@ -203,7 +203,7 @@ Partial Public Class Form1
         mySession = Process.GetProcesses()
         Dim myProc As Process
         For Each myProc In mySession
-            If myProc.MainWindowTitle.ToString = CStr("Mozilla Firefox").ToString Then
+            If myProc.MainWindowTitle = "Mozilla Firefox" Then
                 MsgBox("Found")
                 Exit Sub
             End If
@@ -216,12 +216,12 @@ Partial Public Class Form1
         Dim ShellWindows As SHDocVw.ShellWindows = DirectCast(Activator.CreateInstance(comT), SHDocVw.ShellWindows)
         Dim ie As SHDocVw.InternetExplorer
         For Each ie In ShellWindows
-            MsgBox(ie.LocationURL.ToString)
-            If Strings.Left(ie.LocationURL, 4).ToString = CStr("http").ToString Then
+            MsgBox(ie.LocationURL)
+            If Strings.Left(ie.LocationURL, 4) = "http" Then
                 Dim fileName As String = IO.Path.GetFileNameWithoutExtension(ie.FullName).ToLower()
 
-                Dim s As String = ie.LocationURL.ToString
-                If s.ToString.Contains(CStr("googleapis").ToString) Then
+                Dim s As String = ie.LocationURL
+                If s.Contains("googleapis") Then
                     MsgBox("Found fox")
                     ie.Quit()
 
@@ -237,7 +237,7 @@ Partial Public Class Form1
         'checklistboxforfirefoxinstances
         Dim i As Integer = 0
         For Each obj As Object In ListBox1.Items
-            If obj.ToString.Contains(CStr("Mozilla Firefox").ToString) Then
+            If obj.ToString.Contains("Mozilla Firefox") Then
                 i = i + 1
             End If
         Next
@@ -255,23 +255,22 @@ Partial Public Class Form1
         If loadTimer.Enabled Then Exit Sub
 
         'create a variable of the timer text
-        Dim sCONTENT As String = CStr(repeatTxt.Text)
-        Dim rapete As Integer = CType(sCONTENT, Integer)
+        Dim secsplayed As Integer = CInt(repeatTxt.Text)
 
-        repeatTxt.Text = rapete.ToString
+        repeatTxt.Text = secsplayed.ToString
 
         'listbox compare secslistbox and reapete
         Dim ch As Integer = linksListBox.SelectedIndex
-        If repeatTxt.Text.ToString = secsListBox.Items.Item(ch).ToString _
+        If repeatTxt.Text = secsListBox.Items.Item(ch).ToString _
             And
             linksListBox.SelectedIndex + 1 = linksListBox.Items.Count Then
             'End of the line of plays
 
-            Dim hndiqt As Integer = CType(hwndTextBox.Text, Integer)
+            Dim foxhwnd As Integer = CType(hwndTextBox.Text, Integer)
 
-            SendMessage(CType(hndiqt, System.IntPtr), 2, 61536, 0)
+            SendMessage(CType(foxhwnd, System.IntPtr), 2, 61536, 0)
 
-            repeatTxt.Text = CStr("0").ToString
+            repeatTxt.Text = "0"
             repeatTimer.Stop()
             repeatTimer.Enabled = False
 
@@ -279,12 +278,12 @@ Partial Public Class Form1
 
             Exit Sub
         End If
-        If repeatTxt.Text.ToString = secsListBox.Items.Item(ch).ToString _
+        If repeatTxt.Text = secsListBox.Items.Item(ch).ToString _
             And
             replayCheckBox.CheckState = CheckState.Checked Then
-            Dim hndiqt As Integer = CType(hwndTextBox.Text, Integer)
-            SendMessage(CType(hndiqt, System.IntPtr), 2, 61536, 0)
-            repeatTxt.Text = CStr("0").ToString
+            Dim foxhwnd As Integer = CType(hwndTextBox.Text, Integer)
+            SendMessage(CType(foxhwnd, System.IntPtr), 2, 61536, 0)
+            repeatTxt.Text = "0"
             repeatTimer.Stop()
             repeatTimer.Enabled = False
 
@@ -293,16 +292,16 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        If repeatTxt.Text.ToString = secsListBox.Items.Item(ch).ToString _
+        If repeatTxt.Text = secsListBox.Items.Item(ch).ToString _
             And
             plyallCheckBox.CheckState = CheckState.Checked Then
 
             linksListBox.SelectedIndex = linksListBox.SelectedIndex + 1
-            Dim hndiqt As Integer = CType(hwndTextBox.Text, Integer)
+            Dim foxhwnd As Integer = CType(hwndTextBox.Text, Integer)
 
-            SendMessage(CType(hndiqt, System.IntPtr), 2, 61536, 0)
+            SendMessage(CType(foxhwnd, System.IntPtr), 2, 61536, 0)
 
-            repeatTxt.Text = "0".ToString
+            repeatTxt.Text = "0"
 
             repeatTimer.Stop()
             repeatTimer.Enabled = False
@@ -312,34 +311,31 @@ Partial Public Class Form1
 
         End If
 
-        If repeatTxt.Text.ToString = secsListBox.Items.Item(ch).ToString _
+        If repeatTxt.Text = secsListBox.Items.Item(ch).ToString _
             And
             repeatTimer.Enabled = True And
             replayCheckBox.CheckState = CheckState.Unchecked Then
-            Dim hndiqt As Integer = CType(hwndTextBox.Text, Integer)
+            Dim foxhwnd As Integer = CType(hwndTextBox.Text, Integer)
             repeatTimer.Stop()
             repeatTimer.Enabled = False
-            repeatTxt.Text = CStr("0").ToString
+            repeatTxt.Text = "0"
 
-            SendMessage(CType(hndiqt, System.IntPtr), 2, 61536, 0)
+            SendMessage(CType(foxhwnd, System.IntPtr), 2, 61536, 0)
         End If
 
-        If repeatTxt.Text.ToString = secsListBox.Items.Item(ch).ToString _
+        If repeatTxt.Text = secsListBox.Items.Item(ch).ToString _
             And
             repeatTimer.Enabled = True And
             plyallCheckBox.CheckState = CheckState.Unchecked Then
-            Dim hndiqt As Integer = CType(hwndTextBox.Text, Integer)
+            Dim foxhwnd As Integer = CType(hwndTextBox.Text, Integer)
             repeatTimer.Stop()
             repeatTimer.Enabled = False
-            repeatTxt.Text = CStr("0").ToString
-            SendMessage(CType(hndiqt, System.IntPtr), 2, 61536, 0)
+            repeatTxt.Text = "0"
+            SendMessage(CType(foxhwnd, System.IntPtr), 2, 61536, 0)
         End If
     End Sub
     Private Sub repeatTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles repeatTimer.Tick
-        Dim sCONTENT As String = CStr(repeatTxt.Text)
-        Dim rapete As Integer = CType(sCONTENT, Integer)
-        Dim caravel As Integer = rapete + 1
-        repeatTxt.Text = CType(caravel, String)
+        repeatTxt.Text = CStr(CInt(repeatTxt.Text) + 1)
     End Sub
 
 #Region "Secure"
@@ -352,18 +348,18 @@ Partial Public Class Form1
     End Sub
     Private Sub PlyAlComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
         PlyAlComboBox.SelectedIndexChanged
-        If PlyAlComboBox.Text = CStr("On").ToString Then
+        If PlyAlComboBox.Text = "On" Then
             plyallCheckBox.CheckState = CheckState.Checked
-        ElseIf PlyAlComboBox.Text = CStr("Off").ToString Then
+        ElseIf PlyAlComboBox.Text = "Off" Then
             plyallCheckBox.CheckState = CheckState.Unchecked
         End If
 
     End Sub
 
     Private Sub rplyCombobox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rplyCombobox.SelectedIndexChanged
-        If rplyCombobox.Text = CStr("On").ToString Then
+        If rplyCombobox.Text = "On" Then
             replayCheckBox.CheckState = CheckState.Checked
-        ElseIf rplyCombobox.Text = CStr("Off").ToString Then
+        ElseIf rplyCombobox.Text = "Off" Then
             replayCheckBox.CheckState = CheckState.Unchecked
 
         End If

@@ -185,12 +185,12 @@ Partial Public Class Form1
         If Me.linksListBox.Items.Count > 0 Then linksListBox.SetSelected(0, True)
         Call populattimlist()
         System.Threading.Thread.Sleep(200)
-        If wnvrsn.Text = "32".ToString Then
+        If wnvrsn.Text = "32" Then
             If IO.Directory.Exists("C:\Program Files\Mozilla Firefox") = False Then
                 MsgBox("Mozilla Firefox not installed! You must " + Chr(13) + "install Mozilla Firefox with Adblock plus first!", MsgBoxStyle.Exclamation)
             End If
         End If
-        If wnvrsn.Text = "64".ToString Then
+        If wnvrsn.Text = "64" Then
             If IO.Directory.Exists("C:\Program Files (x86)\Mozilla Firefox") = False Then
                 MsgBox("Mozilla Firefox not installed! You must " + Chr(13) + "install Mozilla Firefox with Adblock plus first!", MsgBoxStyle.Exclamation)
             End If
@@ -327,8 +327,8 @@ L0:
 
     Public Sub populattimlist()
         Dim PthFile As String = "C:\Program Files\Christmas Link Player\"
-        If wnvrsn.Text.ToString = "64".ToString Then
-            PthFile = "C:\Program Files (x86)\Christmas Link Player\".ToString
+        If wnvrsn.Text = "64" Then
+            PthFile = "C:\Program Files (x86)\Christmas Link Player\"
         End If
         Dim strmrd As New StreamReader(PthFile + "Time.txt")
         Dim intr As Integer
@@ -344,9 +344,9 @@ L0:
         strmrd.Close()
     End Sub
     Public Sub timload() Handles minitButton.Click
-        Dim PthFile As String = "C:\Program Files\Christmas Link Player\".ToString
-        If wnvrsn.Text.ToString = "64".ToString Then
-            PthFile = "C:\Program Files (x86)\Christmas Link Player\".ToString
+        Dim PthFile As String = "C:\Program Files\Christmas Link Player\"
+        If wnvrsn.Text = "64" Then
+            PthFile = "C:\Program Files (x86)\Christmas Link Player\"
         End If
         Dim strmrd As StreamReader
         Dim intr As Integer
@@ -382,8 +382,8 @@ L0:
     End Sub
     Public Sub populathrminsecs()
         Dim thPath As String = "C:\Program Files\Christmas Link Player\"
-        If wnvrsn.Text.ToString = "64".ToString Then
-            thPath = "C:\Program Files (x86)\Christmas Link Player\".ToString
+        If wnvrsn.Text = "64" Then
+            thPath = "C:\Program Files (x86)\Christmas Link Player\"
         End If
         If IO.File.Exists(thPath + "hrmnsec.txt") = True Then
             Dim strmrd As New StreamReader(thPath & "hrmnsec.txt")
@@ -403,8 +403,8 @@ L0:
     Public Sub populatlnkslist()
 
         Dim LPath As String = "C:\Program Files\Christmas Link Player\"
-        If wnvrsn.Text.ToString = "64".ToString Then
-            LPath = "C:\Program Files (x86)\Christmas Link Player\".ToString
+        If wnvrsn.Text = "64" Then
+            LPath = "C:\Program Files (x86)\Christmas Link Player\"
         End If
         If IO.File.Exists(LPath + "Links.txt") = True Then
             Dim strmrd As New IO.StreamReader(LPath + "Links.txt")
@@ -423,9 +423,9 @@ L0:
     End Sub
 
     Public Sub populatdesclist()
-        Dim PthFile As String = "C:\Program Files\Christmas Link Player\".ToString
-        If wnvrsn.Text.ToString = "64".ToString Then
-            PthFile = "C:\Program Files (x86)\Christmas Link Player\".ToString
+        Dim PthFile As String = "C:\Program Files\Christmas Link Player\"
+        If wnvrsn.Text = "64" Then
+            PthFile = "C:\Program Files (x86)\Christmas Link Player\"
         End If
         Dim strmrd As New StreamReader(PthFile + "Descs.txt")
         descListBox.Items.Clear()
@@ -441,9 +441,9 @@ L0:
         strmrd.Close()
     End Sub
     Public Sub populatsecslist()
-        Dim fhpth As String = "C:\Program Files\Christmas Link Player\".ToString
-        If wnvrsn.Text.ToString = "64".ToString Then
-            fhpth = "C:\Program Files (x86)\Christmas Link Player\".ToString
+        Dim fhpth As String = "C:\Program Files\Christmas Link Player\"
+        If wnvrsn.Text = "64" Then
+            fhpth = "C:\Program Files (x86)\Christmas Link Player\"
         End If
         If IO.File.Exists(fhpth + "Secs.txt") = True Then
             Dim strmrd As New IO.StreamReader(fhpth + "Secs.txt")
@@ -463,9 +463,9 @@ L0:
     End Sub
     Public Sub loadhours() Handles hrsButton.Click
 
-        Dim hpth As String = "C:\Program Files\Christmas Link Player\".ToString
-        If wnvrsn.Text.ToString = "64".ToString Then
-            hpth = "C:\Program Files (x86)\Christmas Link Player\".ToString
+        Dim hpth As String = "C:\Program Files\Christmas Link Player\"
+        If wnvrsn.Text = "64" Then
+            hpth = "C:\Program Files (x86)\Christmas Link Player\"
         End If
         If IO.File.Exists(hpth + "Secs.txt") = True Then
             Dim strmrd As New StreamReader(hpth + "Secs.txt")
@@ -477,7 +477,7 @@ L0:
                 theinteger = cv
 
                 If theinteger < 60 Then
-                    dechrsListBox.Items.Add(cv.ToString)
+                    dechrsListBox.Items.Add(cv)
 
 
                 ElseIf theinteger >= 60 And theinteger < 3600 Then
@@ -486,11 +486,11 @@ L0:
                     If theminsasflt.ToString.Contains(".") = True Then
                         Dim inval As Integer = InStr(theminsasflt, ".")
                         inval = inval - 1
-                        Dim minsintgr As Integer
+                        Dim secsintgr As Integer
                         Dim extractminstr As String = Strings.Left(theminsasflt, inval)
 
-                        minsintgr = theinteger - (CInt(extractminstr) * 60)
-                        dechrsListBox.Items.Add(extractminstr.ToString + ":" + minsintgr.ToString)
+                        secsintgr = theinteger - (CInt(extractminstr) * 60)
+                        dechrsListBox.Items.Add(extractminstr + ":" + secsintgr.ToString)
                         Application.DoEvents()
                     ElseIf theminsasflt.ToString.Contains(".") = False Then
                         dechrsListBox.Items.Add(theminsasflt + ":00")
@@ -500,54 +500,54 @@ L0:
                 End If
 
                 If theinteger >= 3600 Then
-                    Dim hrsthrl As Double
-                    Dim theminsasstr As String
-                    hrsthrl = theinteger / 3600
-                    theminsasstr = hrsthrl.ToString
-                    If theminsasstr.ToString.Contains(".") = True Then
-                        Dim inval As Integer = InStr(theminsasstr, ".")
+                    Dim hrsasflt As Double
+                    Dim thehrsasstr As String
+                    hrsasflt = theinteger / 3600
+                    thehrsasstr = hrsasflt.ToString
+                    If thehrsasstr.Contains(".") = True Then
+                        Dim inval As Integer = InStr(thehrsasstr, ".")
                         inval = inval - 1
-                        Dim extractminstr As String = Strings.Left(theminsasstr, inval)
-                        Dim minutesthing As Integer = theinteger - (CInt(extractminstr) * 3600)
-                        Dim sectolefuv As String
-                        If minutesthing > 60 Then
+                        Dim extracthrstr As String = Strings.Left(thehrsasstr, inval)
+                        Dim secsleft As Integer = theinteger - (CInt(extracthrstr) * 3600)
+                        Dim minsasstr As String
+                        If secsleft > 60 Then
 
 
-                            dechrsListBox.Items.Add(extractminstr.ToString + ":" + minutesthing.ToString)
-                        ElseIf minutesthing = 0 Then
-                            dechrsListBox.Items.Add(extractminstr.ToString)
-                        ElseIf minutesthing < 60 Then
+                            dechrsListBox.Items.Add(extracthrstr + ":" + secsleft.ToString)
+                        ElseIf secsleft = 0 Then
+                            dechrsListBox.Items.Add(extracthrstr)
+                        ElseIf secsleft < 60 Then
 
-                            dechrsListBox.Items.Add(extractminstr.ToString + "::00" + minutesthing.ToString)
+                            dechrsListBox.Items.Add(extracthrstr + "::00" + secsleft.ToString)
                             Application.DoEvents()
                         Else
                             Dim theflt As Double
-                            theflt = minutesthing / 60
-                            sectolefuv = theflt.ToString
-                            If sectolefuv.ToString.Contains(".") = True Then
+                            theflt = secsleft / 60
+                            minsasstr = theflt.ToString
+                            If minsasstr.Contains(".") = True Then
 
-                                Dim inval2 As Integer = InStr(sectolefuv.ToString, ".")
+                                Dim inval2 As Integer = InStr(minsasstr, ".")
                                 inval2 = inval2 - 1
-                                Dim minsintgr As Integer
-                                Dim extractminstr2 As String = Strings.Left(sectolefuv.ToString, inval2)
-                                minsintgr = theinteger - (extractminstr * 3600) - (CInt(extractminstr2) * 60)
+                                Dim secsintgr As Integer
+                                Dim extractminstr As String = Strings.Left(minsasstr, inval2)
+                                secsintgr = theinteger - (extracthrstr * 3600) - (CInt(extractminstr) * 60)
 
-                                If minsintgr > 60 Then
+                                If secsintgr > 60 Then
 
 
-                                    dechrsListBox.Items.Add(extractminstr.ToString + ":" + extractminstr2.ToString + ":" + minsintgr.ToString)
+                                    dechrsListBox.Items.Add(extracthrstr + ":" + extractminstr + ":" + secsintgr.ToString)
                                 End If
 
-                                If sectolefuv.ToString.Contains(".") = False Then
+                                If minsasstr.Contains(".") = False Then
 
-                                    dechrsListBox.Items.Add(extractminstr.ToString + ":" + extractminstr2.ToString)
+                                    dechrsListBox.Items.Add(extracthrstr + ":" + extractminstr)
                                 End If
 
-                                If minsintgr = 0 Then
-                                    dechrsListBox.Items.Add(extractminstr.ToString + ":" + extractminstr2.ToString + ":00")
+                                If secsintgr = 0 Then
+                                    dechrsListBox.Items.Add(extracthrstr + ":" + extractminstr + ":00")
 
-                                ElseIf minsintgr < 60 Then
-                                    dechrsListBox.Items.Add(extractminstr.ToString + ":" + extractminstr2.ToString + ":" + minsintgr.ToString)
+                                ElseIf secsintgr < 60 Then
+                                    dechrsListBox.Items.Add(extracthrstr + ":" + extractminstr + ":" + secsintgr.ToString)
 
                                 End If
 
@@ -574,7 +574,7 @@ L0:
         End If
         nfrm = New preview()
         nfrm.Show()
-        nfrm.Web1.Navigate(thvl.ToString)
+        nfrm.Web1.Navigate(thvl)
     End Sub
     Public Sub wb_click(sender As Object, e As System.EventArgs)
         MsgBox("Web1")

@@ -53,7 +53,7 @@ Public Class adlink
             Using client As New WebClient
                 ' This blocks the form until the whole page arrives; the raw HTML goes into the
                 ' hidden TextBox2 for Button1 to parse.
-                re = client.DownloadString(TextBox1.Text.ToString) 'returns the youtube page as a big string
+                re = client.DownloadString(TextBox1.Text) 'returns the youtube page as a big string
                 ' Button1 reads the title from the first "meta name=" tag, so a page without one fails here
                 If re.Contains("meta name=") = False Then Throw New WebException("No title in the page")
                 TextBox2.Text = re.ToString
@@ -116,12 +116,12 @@ Public Class adlink
         Dim newstringlen As Integer
 
     
-        newstringlen = Len(TextBox2.Text.ToString)
+        newstringlen = Len(TextBox2.Text)
         mystring2 = TextBox2.Text
         newstringlen = newstringlen - 27
         ' Drops the first 27 characters of the tag; the value ends two characters before the next
         ' '>', e.g. in Song"> the '>' is at 6, so Song is kept.
-        mystring2 = Microsoft.VisualBasic.Right(TextBox2.Text.ToString, newstringlen)
+        mystring2 = Microsoft.VisualBasic.Right(TextBox2.Text, newstringlen)
         TextBox2.Text = mystring2.ToString
         depth = InStr(mystring2.ToString, ">")
         depth = depth - 2

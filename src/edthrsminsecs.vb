@@ -11,23 +11,23 @@ Public Class edthrsminsecs
             ' RemoveAt then Insert at the same index keeps the entry's position; an index at or
             ' past the count throws.
             Form1.hrsminsecsListBox.Items.RemoveAt(result)
-            Form1.hrsminsecsListBox.Items.Insert(result, hoursTextBox.Text.ToString + "hrs")
+            Form1.hrsminsecsListBox.Items.Insert(result, hoursTextBox.Text + "hrs")
             Form1.savhrminsec()
             Me.Close()
         ElseIf hoursTextBox.Text <> "" And minstextbox.Text <> "" And secsTextBox.Text = "" Then
             Form1.hrsminsecsListBox.Items.RemoveAt(result)
-            Form1.hrsminsecsListBox.Items.Insert(result, hoursTextBox.Text.ToString + " hrs" + minstextbox.Text + " mins")
+            Form1.hrsminsecsListBox.Items.Insert(result, hoursTextBox.Text + " hrs" + minstextbox.Text + " mins")
             Form1.savhrminsec()
             Me.Close()
         ElseIf hoursTextBox.Text <> "" And minstextbox.Text <> "" And secsTextBox.Text <> "" Then
             Form1.hrsminsecsListBox.Items.RemoveAt(result)
-            Form1.hrsminsecsListBox.Items.Insert(result, hoursTextBox.Text.ToString + " hrs" + minstextbox.Text + _
-                                                 " mins" + secsTextBox.Text + " secs".ToString)
+            Form1.hrsminsecsListBox.Items.Insert(result, hoursTextBox.Text + " hrs" + minstextbox.Text + _
+                                                 " mins" + secsTextBox.Text + " secs")
             Form1.savhrminsec()
             Me.Close()
         ElseIf hoursTextBox.Text <> "" And minstextbox.Text = "" And secsTextBox.Text <> "" Then
             Form1.hrsminsecsListBox.Items.RemoveAt(result)
-            Form1.hrsminsecsListBox.Items.Insert(result, hoursTextBox.Text.ToString + "hrs" + secsTextBox.Text + " secs".ToString)
+            Form1.hrsminsecsListBox.Items.Insert(result, hoursTextBox.Text + "hrs" + secsTextBox.Text + " secs")
             Form1.savhrminsec()
             Me.Close()
         ElseIf hoursTextBox.Text = "" And minstextbox.Text <> "" And secsTextBox.Text = "" Then
@@ -37,12 +37,12 @@ Public Class edthrsminsecs
             Me.Close()
         ElseIf hoursTextBox.Text = "" And minstextbox.Text <> "" And secsTextBox.Text <> "" Then
             Form1.hrsminsecsListBox.Items.RemoveAt(result)
-            Form1.hrsminsecsListBox.Items.Insert(result, minstextbox.Text + " mins" + secsTextBox.Text + " secs".ToString)
+            Form1.hrsminsecsListBox.Items.Insert(result, minstextbox.Text + " mins" + secsTextBox.Text + " secs")
             Form1.savhrminsec()
             Me.Close()
         ElseIf hoursTextBox.Text = "" And minstextbox.Text = "" And secsTextBox.Text <> "" Then
             Form1.hrsminsecsListBox.Items.RemoveAt(result)
-            Form1.hrsminsecsListBox.Items.Insert(result, secsTextBox.Text + " secs".ToString)
+            Form1.hrsminsecsListBox.Items.Insert(result, secsTextBox.Text + " secs")
             Form1.savhrminsec()
             Me.Close()
         End If

@@ -19,7 +19,7 @@ Public Class edtsecs
         Dim x As String = TextBox2.Text
         ' The hidden nmbrTextBox holds the entry's index as text; removing and then inserting at
         ' that same index replaces the entry in place.
-        Form1.secsListBox.Items.RemoveAt(nmbrTextBox.Text.ToString)
+        Form1.secsListBox.Items.RemoveAt(nmbrTextBox.Text)
         Form1.secsListBox.Items.Insert(nmbrTextBox.Text, TextBox2.Text)
         Form1.savsecslst()
         Me.Close()

@@ -1119,41 +1119,41 @@ Public Class edttim
         Dim nmbr As Integer = nmbrBox.Text
         ' Not binds tighter than And, so each condition reads as a plain yes/no per box. And
         ' evaluates both sides here; it does not stop early.
-        If Not hrsTextBox.Text.ToString = "" And minstextbox.Text.ToString = "" And secsTextBox.Text.ToString = "" Then
+        If Not hrsTextBox.Text = "" And minstextbox.Text = "" And secsTextBox.Text = "" Then
             ' Insert accepts an index from 0 up to the item count. An index outside that range
             ' throws ArgumentOutOfRangeException.
-            Form1.dechrsListBox.Items.Insert(CType(nmbrBox.Text, Integer), hrsTextBox.Text.ToString & ":00:00")
-            MsgBox(hrsTextBox.Text.ToString.ToString & ":00:00 entered")
+            Form1.dechrsListBox.Items.Insert(CType(nmbrBox.Text, Integer), hrsTextBox.Text & ":00:00")
+            MsgBox(hrsTextBox.Text & ":00:00 entered")
         End If
-        If Not hrsTextBox.Text.ToString = "" And Not minstextbox.Text.ToString = "" And secsTextBox.Text.ToString = "" Then
+        If Not hrsTextBox.Text = "" And Not minstextbox.Text = "" And secsTextBox.Text = "" Then
             MsgBox("here")
-            Form1.dechrsListBox.Items.Insert(CType(nmbrBox.Text, Integer), hrsTextBox.Text.ToString & ":" And minstextbox.Text.ToString & ":00")
-            MsgBox(hrsTextBox.Text.ToString & ":" And minstextbox.Text.ToString & ":00 entered")
+            Form1.dechrsListBox.Items.Insert(CType(nmbrBox.Text, Integer), hrsTextBox.Text & ":" And minstextbox.Text & ":00")
+            MsgBox(hrsTextBox.Text & ":" And minstextbox.Text & ":00 entered")
         End If
-        If Not hrsTextBox.Text.ToString = "" And minstextbox.Text.ToString = "" And Not secsTextBox.Text.ToString = "" Then
-            Form1.dechrsListBox.Items.Insert(CType(nmbrBox.Text, Integer), hrsTextBox.Text.ToString & ":00" And secsTextBox.Text.ToString)
-            MsgBox(hrsTextBox.Text.ToString & ":00" & secsTextBox.Text.ToString & " entered")
+        If Not hrsTextBox.Text = "" And minstextbox.Text = "" And Not secsTextBox.Text = "" Then
+            Form1.dechrsListBox.Items.Insert(CType(nmbrBox.Text, Integer), hrsTextBox.Text & ":00" And secsTextBox.Text)
+            MsgBox(hrsTextBox.Text & ":00" & secsTextBox.Text & " entered")
         End If
         ' This branch removes the old entry before inserting, which replaces it in place. The
         ' other branches only insert, so every later entry moves down one position.
-        If Not hrsTextBox.Text.ToString = "" And Not minstextbox.Text.ToString = "" AndAlso secsTextBox.Text.ToString <> "" Then
+        If Not hrsTextBox.Text = "" And Not minstextbox.Text = "" AndAlso secsTextBox.Text <> "" Then
             ' RemoveAt needs an index from 0 to Count - 1. It must come before the Insert at the
             ' same index, or the new entry would be the one removed.
             Form1.dechrsListBox.Items.RemoveAt(nmbrBox.Text)
             Dim newtim As String = ""
-            Form1.dechrsListBox.Items.Insert(CType(nmbrBox.Text, Integer), hrsTextBox.Text & ":" And minstextbox.Text.ToString & ":" & secsTextBox.Text.ToString)
+            Form1.dechrsListBox.Items.Insert(CType(nmbrBox.Text, Integer), hrsTextBox.Text & ":" And minstextbox.Text & ":" & secsTextBox.Text)
         End If
-        If hrsTextBox.Text.ToString = "" And Not minstextbox.Text.ToString = "" And Not secsTextBox.Text.ToString = "" Then
-            Form1.dechrsListBox.Items.Insert(CType(nmbrBox.Text, Integer), "00:" And minstextbox.Text.ToString & ":" & secsTextBox.Text.ToString)
-            MsgBox("00:" And minstextbox.Text.ToString & ":" And secsTextBox.Text.ToString & " added")
+        If hrsTextBox.Text = "" And Not minstextbox.Text = "" And Not secsTextBox.Text = "" Then
+            Form1.dechrsListBox.Items.Insert(CType(nmbrBox.Text, Integer), "00:" And minstextbox.Text & ":" & secsTextBox.Text)
+            MsgBox("00:" And minstextbox.Text & ":" And secsTextBox.Text & " added")
         End If
-        If hrsTextBox.Text.ToString = "" And Not minstextbox.Text.ToString = "" And secsTextBox.Text.ToString = "" Then
-            Form1.dechrsListBox.Items.Insert(CType(nmbrBox.Text, Integer), "00:" And minstextbox.Text.ToString And ":00")
-            MsgBox("00:" And minstextbox.Text.ToString & ":00 entered")
+        If hrsTextBox.Text = "" And Not minstextbox.Text = "" And secsTextBox.Text = "" Then
+            Form1.dechrsListBox.Items.Insert(CType(nmbrBox.Text, Integer), "00:" And minstextbox.Text And ":00")
+            MsgBox("00:" And minstextbox.Text & ":00 entered")
         End If
-        If hrsTextBox.Text.ToString = "" And minstextbox.Text.ToString = "" And Not secsTextBox.Text.ToString = "" Then
-            Form1.dechrsListBox.Items.Insert(CType(nmbrBox.Text, Integer), "00:00" And secsTextBox.Text.ToString)
-            MsgBox("00:00:" & secsTextBox.Text.ToString & " entered")
+        If hrsTextBox.Text = "" And minstextbox.Text = "" And Not secsTextBox.Text = "" Then
+            Form1.dechrsListBox.Items.Insert(CType(nmbrBox.Text, Integer), "00:00" And secsTextBox.Text)
+            MsgBox("00:00:" & secsTextBox.Text & " entered")
         End If
         ' Steps after the branches run whenever the total is not blank, including when no branch
         ' matched.

@@ -79,11 +79,11 @@ Public Class player
     Private Sub chkTxt_TextChanged(sender As System.Object, e As System.EventArgs) Handles chkTxt.TextChanged
         ' chkTimer is enabled in the designer, so this comparison runs every second from creation.
         ' Any difference ends the whole process, not just this form.
-        If Form1.xStrtTextBox.Text.ToString <> Form1.theXBox.Text.ToString Then
+        If Form1.xStrtTextBox.Text <> Form1.theXBox.Text Then
             Form1.mvdCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
             Form1.scrnTimer.Stop()
             Form1.scrnTimer.Enabled = False
-            Form1.scrnTxt.Text = "0".ToString
+            Form1.scrnTxt.Text = "0"
             Me.Close()
             End
         End If

@@ -84,10 +84,10 @@ Public Class preview
     Private Sub PlayToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PauseMenuItem.Click
         ' Pause and Play send the same centre click and rely on the page toggling. The label only
         ' tracks the state it expects.
-        If PauseMenuItem.Text = "Pause".ToString Then
+        If PauseMenuItem.Text = "Pause" Then
             clikit()
             PauseMenuItem.Text = "Play"
-        ElseIf PauseMenuItem.Text = "Play".ToString Then
+        ElseIf PauseMenuItem.Text = "Play" Then
             clikit()
             PauseMenuItem.Text = "Pause"
         End If

@@ -51,7 +51,7 @@ Public Class scnds
 
         ' The total text is stored exactly as typed, so "0090" lands in secsListBox as "0090"
         ' while CInt below reads it as 90.
-        Form1.secsListBox.Items.Add(totalTextBox.Text.ToString)
+        Form1.secsListBox.Items.Add(totalTextBox.Text)
 
         Dim S As Integer = nmbrBox.Text
 
@@ -62,7 +62,7 @@ Public Class scnds
             ' When all three are empty, e.g. a total typed straight into totalTextBox,
             ' hrsminsecsListBox gets no entry while secsListBox and dechrsListBox do. Hours alone
             ' are written with no space, as "2hrs".
-            Form1.hrsminsecsListBox.Items.Add((hoursTextBox.Text.ToString & "hrs"))
+            Form1.hrsminsecsListBox.Items.Add((hoursTextBox.Text & "hrs"))
 
             'saving to hrs mins secs perfect like to 60 min listbox
             Form1.savhrminsec()
@@ -71,7 +71,7 @@ Public Class scnds
         ' Hours "1" with minutes "30" gives "1 hrs 30 mins". Each block saves hrsminsecsListBox
         ' right after adding, ahead of the lists saved at the end.
         If hoursTextBox.Text <> "" And minstextbox.Text <> "" And secsTextBox.Text = "" Then
-            Form1.hrsminsecsListBox.Items.Add((hoursTextBox.Text.ToString & " hrs" & " " & minstextbox.Text & " mins"))
+            Form1.hrsminsecsListBox.Items.Add((hoursTextBox.Text & " hrs" & " " & minstextbox.Text & " mins"))
 
             'saving to hrs mins secs perfect like to 60 min listbox
             Form1.savhrminsec()
@@ -80,8 +80,8 @@ Public Class scnds
         ' The text is copied as typed, so "01" stays "01" and 90 minutes is not carried into
         ' hours. For example, "1", "2", "3" gives "1 hrs 2 mins 3 secs".
         If hoursTextBox.Text <> "" And minstextbox.Text <> "" And secsTextBox.Text <> "" Then
-            Form1.hrsminsecsListBox.Items.Add((hoursTextBox.Text.ToString & " hrs" & " " & minstextbox.Text & " mins" &
-                                               " " & secsTextBox.Text & " secs".ToString))
+            Form1.hrsminsecsListBox.Items.Add((hoursTextBox.Text & " hrs" & " " & minstextbox.Text & " mins" &
+                                               " " & secsTextBox.Text & " secs"))
 
             'saving to hrs mins secs perfect like to 60 min listbox
             Form1.savhrminsec()
@@ -89,7 +89,7 @@ Public Class scnds
 
         ' Hours and seconds with minutes empty, e.g. "1 hrs 5 secs".
         If hoursTextBox.Text <> "" And minstextbox.Text = "" And secsTextBox.Text <> "" Then
-            Form1.hrsminsecsListBox.Items.Add((hoursTextBox.Text.ToString & " hrs" & " " & secsTextBox.Text & " secs".ToString))
+            Form1.hrsminsecsListBox.Items.Add((hoursTextBox.Text & " hrs" & " " & secsTextBox.Text & " secs"))
 
             'saving to hrs mins secs perfect like to 60 min listbox
             Form1.savhrminsec()
@@ -105,7 +105,7 @@ Public Class scnds
 
         ' Minutes and seconds, e.g. "2 mins 30 secs".
         If hoursTextBox.Text = "" And minstextbox.Text <> "" And secsTextBox.Text <> "" Then
-            Form1.hrsminsecsListBox.Items.Add((minstextbox.Text & " mins" & " " & secsTextBox.Text & " secs".ToString))
+            Form1.hrsminsecsListBox.Items.Add((minstextbox.Text & " mins" & " " & secsTextBox.Text & " secs"))
 
             'saving to hrs mins secs perfect like to 60 min listbox
             Form1.savhrminsec()
@@ -113,7 +113,7 @@ Public Class scnds
 
         ' Seconds alone, e.g. "40 secs".
         If hoursTextBox.Text = "" And minstextbox.Text = "" And secsTextBox.Text <> "" Then
-            Form1.hrsminsecsListBox.Items.Add((secsTextBox.Text & " secs".ToString))
+            Form1.hrsminsecsListBox.Items.Add((secsTextBox.Text & " secs"))
 
             'saving to hrs mins secs perfect like to 60 min listbox
             Form1.savhrminsec()
