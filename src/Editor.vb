@@ -20,8 +20,8 @@ Public Class Editor
         End If
 
         ' An appended link goes to the end, so the index used below is unchanged.
-        If Form1.linksListBox.Items.Contains(s.ToString) = False Then
-            Form1.linksListBox.Items.Add(s.ToString)
+        If Form1.linksListBox.Items.Contains(s) = False Then
+            Form1.linksListBox.Items.Add(s)
             Form1.savlst()
             TextBox1.Text = ""
             Form1.linksListBox.Visible = True

@@ -6,7 +6,7 @@ Public Class adlink
     ''' <summary>
     ''' A string holding one double-quote character; Button2 strips it from the extracted length.
     ''' </summary>
-    Const s1 = """"
+    Const quotechar = """"
 
     Private Sub linkadButton_Click(sender As System.Object, e As System.EventArgs) Handles linkadButton.Click
 
@@ -30,7 +30,7 @@ Public Class adlink
         End If
 
         
-        If Form1.linksListBox.Items.Contains(s.ToString) = True Then
+        If Form1.linksListBox.Items.Contains(s) = True Then
             TextBox1.Text = ""
             MsgBox("Link already exists in list.")
             Exit Sub
@@ -38,10 +38,10 @@ Public Class adlink
         ' Disabled before the download so a second click cannot start another add.
         linkadButton.Enabled = False
 
-        If Form1.linksListBox.Items.Contains(s.ToString) = False Then
+        If Form1.linksListBox.Items.Contains(s) = False Then
             ' The link is added and saved before the page is fetched; the Catch below takes it
             ' out again when the download fails.
-            Form1.linksListBox.Items.Add(Trim(s.ToString))
+            Form1.linksListBox.Items.Add(Trim(s))
             Form1.savlst()
             Form1.linksListBox.Visible = True
         End If
@@ -56,7 +56,7 @@ Public Class adlink
                 re = client.DownloadString(TextBox1.Text) 'returns the youtube page as a big string
                 ' Button1 reads the title from the first "meta name=" tag, so a page without one fails here
                 If re.Contains("meta name=") = False Then Throw New WebException("No title in the page")
-                TextBox2.Text = re.ToString
+                TextBox2.Text = re
             End Using
         Catch ex As Exception
             Form1.linksListBox.Items.RemoveAt(Form1.linksListBox.Items.Count - 1)
@@ -102,12 +102,12 @@ Public Class adlink
         ' the first "meta name=".
         While Microsoft.VisualBasic.Left(mystring, 10) <> "meta name="
             Dim lenstr As Integer
-            lenstr = Len(mystring.ToString)
+            lenstr = Len(mystring)
             lenstr = lenstr - 1
-            mystring = Microsoft.VisualBasic.Right(mystring.ToString, (lenstr))
+            mystring = Microsoft.VisualBasic.Right(mystring, (lenstr))
 
             If Microsoft.VisualBasic.Left(mystring, 10) = "meta name=" Then
-                TextBox2.Text = mystring.ToString
+                TextBox2.Text = mystring
             End If
 
         End While
@@ -122,8 +122,8 @@ Public Class adlink
         ' Drops the first 27 characters of the tag; the value ends two characters before the next
         ' '>', e.g. in Song"> the '>' is at 6, so Song is kept.
         mystring2 = Microsoft.VisualBasic.Right(TextBox2.Text, newstringlen)
-        TextBox2.Text = mystring2.ToString
-        depth = InStr(mystring2.ToString, ">")
+        TextBox2.Text = mystring2
+        depth = InStr(mystring2, ">")
         depth = depth - 2
         stringout = Microsoft.VisualBasic.Left(mystring2, depth)
         ' Decoded before filtering so the filter removes the whole entity instead of leaving 39 or
@@ -141,7 +141,7 @@ Public Class adlink
             If InStr(myAllowedChars, MyChar) Then cleaned += (MyChar)
         Next counter
 
-        TextBox2.Text = cleaned.ToString
+        TextBox2.Text = cleaned
 
         
         Form1.descListBox.Items.Add(Trim(TextBox2.Text))
@@ -187,12 +187,12 @@ Public Class adlink
         While Microsoft.VisualBasic.Left(mystring, 14) <> "length_seconds"
             If mystring = "" Then Exit Sub
             Dim lenstr As Integer
-            lenstr = Len(mystring.ToString)
+            lenstr = Len(mystring)
             lenstr = lenstr - 1
-            mystring = Microsoft.VisualBasic.Right(mystring.ToString, (lenstr))
+            mystring = Microsoft.VisualBasic.Right(mystring, (lenstr))
 
             If Microsoft.VisualBasic.Left(mystring, 14) = "length_seconds" Then
-                TextBox3.Text = mystring.ToString
+                TextBox3.Text = mystring
             End If
 
         End While
@@ -210,9 +210,9 @@ Public Class adlink
 
 
         If newstr.Contains(":") = True Then newstr = newstr.Replace(":", "")
-        If newstr.Contains(s1) = True Then newstr = newstr.Replace(s1, "")
+        If newstr.Contains(quotechar) = True Then newstr = newstr.Replace(quotechar, "")
         If newstr.Contains("length_seconds") = True Then newstr = newstr.Replace("length_seconds", "")
-        Form1.secsListBox.Items.Add(newstr.ToString)
+        Form1.secsListBox.Items.Add(newstr)
         Application.DoEvents()
         Application.DoEvents()
 

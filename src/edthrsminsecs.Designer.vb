@@ -25,7 +25,7 @@ Partial Class edthrsminsecs
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(edthrsminsecs))
         Me.Label4 = New System.Windows.Forms.Label()
         Me.minstextbox = New System.Windows.Forms.TextBox()
-        Me.calkButton = New System.Windows.Forms.Button()
+        Me.doneButton = New System.Windows.Forms.Button()
         Me.secsTextBox = New System.Windows.Forms.TextBox()
         Me.hoursTextBox = New System.Windows.Forms.TextBox()
         Me.Label3 = New System.Windows.Forms.Label()
@@ -51,14 +51,14 @@ Partial Class edthrsminsecs
         Me.minstextbox.Size = New System.Drawing.Size(100, 20)
         Me.minstextbox.TabIndex = 101
         '
-        'calkButton
+        'doneButton
         '
-        Me.calkButton.Location = New System.Drawing.Point(124, 165)
-        Me.calkButton.Name = "calkButton"
-        Me.calkButton.Size = New System.Drawing.Size(71, 20)
-        Me.calkButton.TabIndex = 103
-        Me.calkButton.Text = "Done"
-        Me.calkButton.UseVisualStyleBackColor = True
+        Me.doneButton.Location = New System.Drawing.Point(124, 165)
+        Me.doneButton.Name = "doneButton"
+        Me.doneButton.Size = New System.Drawing.Size(71, 20)
+        Me.doneButton.TabIndex = 103
+        Me.doneButton.Text = "Done"
+        Me.doneButton.UseVisualStyleBackColor = True
         '
         'secsTextBox
         '
@@ -116,7 +116,7 @@ Partial Class edthrsminsecs
         Me.Controls.Add(Me.nmbrBox)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.minstextbox)
-        Me.Controls.Add(Me.calkButton)
+        Me.Controls.Add(Me.doneButton)
         Me.Controls.Add(Me.secsTextBox)
         Me.Controls.Add(Me.hoursTextBox)
         Me.Controls.Add(Me.Label3)
@@ -131,7 +131,7 @@ Partial Class edthrsminsecs
     End Sub
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents minstextbox As System.Windows.Forms.TextBox
-    Friend WithEvents calkButton As System.Windows.Forms.Button
+    Friend WithEvents doneButton As System.Windows.Forms.Button
     Friend WithEvents secsTextBox As System.Windows.Forms.TextBox
     Friend WithEvents hoursTextBox As System.Windows.Forms.TextBox
     Friend WithEvents Label3 As System.Windows.Forms.Label

@@ -3,7 +3,7 @@
 ''' filled in.
 ''' </summary>
 Public Class edthrsminsecs
-    Private Sub calkButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles calkButton.Click
+    Private Sub doneButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles doneButton.Click
         ' nmbrBox is hidden and defaults to "0"; CInt throws if it does not hold a number.
         Dim result As Integer = CInt(nmbrBox.Text)
         ' Only the seven non-empty combinations match; with all three boxes empty nothing changes.

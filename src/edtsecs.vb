@@ -16,7 +16,6 @@ Public Class edtsecs
             MsgBox("No numeric seconds entered")
             Exit Sub
         End If
-        Dim x As String = TextBox2.Text
         ' The hidden nmbrTextBox holds the entry's index as text; removing and then inserting at
         ' that same index replaces the entry in place.
         Form1.secsListBox.Items.RemoveAt(nmbrTextBox.Text)

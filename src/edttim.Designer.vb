@@ -33,7 +33,7 @@ Partial Class edttim
         Me.nmbrBox = New System.Windows.Forms.TextBox()
         Me.totalTextBox = New System.Windows.Forms.TextBox()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.edtButton = New System.Windows.Forms.Button()
+        Me.totalButton = New System.Windows.Forms.Button()
         Me.txtTime = New System.Windows.Forms.TextBox()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.Button1 = New System.Windows.Forms.Button()
@@ -127,15 +127,15 @@ Partial Class edttim
         Me.Label1.TabIndex = 101
         Me.Label1.Text = "Total Seconds:"
         '
-        'edtButton
+        'totalButton
         '
-        Me.edtButton.Location = New System.Drawing.Point(5, 181)
-        Me.edtButton.Name = "edtButton"
-        Me.edtButton.Size = New System.Drawing.Size(71, 20)
-        Me.edtButton.TabIndex = 112
-        Me.edtButton.Text = "Total"
-        Me.edtButton.UseVisualStyleBackColor = True
-        Me.edtButton.Visible = False
+        Me.totalButton.Location = New System.Drawing.Point(5, 181)
+        Me.totalButton.Name = "totalButton"
+        Me.totalButton.Size = New System.Drawing.Size(71, 20)
+        Me.totalButton.TabIndex = 112
+        Me.totalButton.Text = "Total"
+        Me.totalButton.UseVisualStyleBackColor = True
+        Me.totalButton.Visible = False
         '
         'txtTime
         '
@@ -169,7 +169,7 @@ Partial Class edttim
         Me.ClientSize = New System.Drawing.Size(397, 201)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.txtTime)
-        Me.Controls.Add(Me.edtButton)
+        Me.Controls.Add(Me.totalButton)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.minstextbox)
         Me.Controls.Add(Me.secsTextBox)
@@ -196,7 +196,7 @@ Partial Class edttim
     Friend WithEvents nmbrBox As System.Windows.Forms.TextBox
     Friend WithEvents totalTextBox As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents edtButton As System.Windows.Forms.Button
+    Friend WithEvents totalButton As System.Windows.Forms.Button
     Friend WithEvents txtTime As System.Windows.Forms.TextBox
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents Button1 As System.Windows.Forms.Button

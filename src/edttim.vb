@@ -1,9 +1,9 @@
 ''' <summary>
 ''' Dialog that rewrites one entry of Form1.dechrsListBox. nmbrBox holds the zero-based index of
 ''' that entry and starts at "0". totalTextBox takes the length in seconds, and Button1 ("Reset")
-''' writes the converted value. The hours, minutes and seconds boxes and edtButton are hidden by the
-''' designer settings. All list changes go through the Form1 default instance, so that instance must
-''' be the window holding the list.
+''' writes the converted value. The hours, minutes and seconds boxes and totalButton are hidden by
+''' the designer settings. All list changes go through the Form1 default instance, so that instance
+''' must be the window holding the list.
 ''' </summary>
 Public Class edttim
 
@@ -1171,7 +1171,7 @@ Public Class edttim
     ''' Same calculation as calcTotal, run by the hidden "Total" button. It fills totalTextBox from
     ''' hours, minutes and seconds. Example: 0 h, 10 min, 30 s gives 630.
     ''' </summary>
-    Private Sub edtButton_Click(sender As Object, e As System.EventArgs) Handles edtButton.Click
+    Private Sub totalButton_Click(sender As Object, e As System.EventArgs) Handles totalButton.Click
         Dim tothrs As Integer = 0
         Dim totmins As Integer = 0
         Dim totsecs As Integer = 0

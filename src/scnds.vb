@@ -2013,7 +2013,7 @@ Public Class scnds
 
                 Dim Ssmal As Integer = S - (CInt(NewS) * 60)
 
-                minstextbox.Text = ("" & NewS.ToString)
+                minstextbox.Text = NewS
                 secsTextBox.Text = ("" & Ssmal.ToString)
 
             ElseIf M2.ToString.Contains(".") = False Then
@@ -2028,11 +2028,11 @@ Public Class scnds
             ' the remainder Ssmal is 125. A whole number of hours such as 7200 has no "." in its
             ' text, and then no box is written at all.
             Dim H2 As String = (S / 3600).ToString
-            If H2.ToString.Contains(".") Then
+            If H2.Contains(".") Then
 
                 Dim Pos As Integer = InStr(H2, ".") - 1
                 Dim NewH As String = Strings.Left(H2, Pos)
-                hoursTextBox.Text = ("" & NewH.ToString)
+                hoursTextBox.Text = NewH
 
 
                 Dim Ssmal As Integer = S - (CInt(NewH) * 3600)
@@ -2052,11 +2052,11 @@ Public Class scnds
                     If Mss.ToString.Contains(".") Then
                         Dim Posms As Integer = InStr(Mss.ToString, ".") - 1
 
-                        Dim NewSecs As String = Strings.Left(Mss.ToString, Posms)
+                        Dim NewMins As String = Strings.Left(Mss.ToString, Posms)
 
-                        minstextbox.Text = NewSecs.ToString
+                        minstextbox.Text = NewMins
 
-                        Dim Ssms As Integer = S - (NewH * 3600) - (CInt(NewSecs) * 60)
+                        Dim Ssms As Integer = S - (NewH * 3600) - (CInt(NewMins) * 60)
 
 
                         ' Ssms is what is left after whole minutes are taken off a remainder that

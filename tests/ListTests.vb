@@ -181,10 +181,10 @@ Public Class ListTests
         main.linksListBox.SelectedIndex = 1
         main.ToolStripMenuItem6.PerformClick()
         Dim hms = Only(Of edthrsminsecs)()
-        hms.calkButton.PerformClick()
+        hms.doneButton.PerformClick()
         Assert.Equal({First(4), Second(4)}, main.hrsminsecsListBox.Items.Cast(Of String))
         hms.minstextbox.Text = "90"
-        hms.calkButton.PerformClick()
+        hms.doneButton.PerformClick()
         Assert.Equal({First(4), "90 mins"}, Lines("hrmnsec.txt"))
 
         main.linksListBox.SelectedIndex = -1
