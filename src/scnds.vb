@@ -13,6 +13,11 @@ Public Class scnds
     Public myCaller As Form1
 
     ''' <summary>
+    ''' Printable ASCII other than digits and ".": what the four character filters below reject.
+    ''' </summary>
+    Private Const rejected As String = "[!-~-[0-9.]]"
+
+    ''' <summary>
     ''' Done handler. Text that is not a number, such as empty text or "." alone, shows a message
     ''' and returns with nothing changed and the dialog still open. A number reaches the CInt
     ''' further down.
@@ -194,15 +199,9 @@ Public Class scnds
     ''' text without the listed characters, so digits after a bad character in the middle stay.
     ''' </summary>
     Private Sub totalTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles totalTextBox.TextChanged
-        Dim tempS = totalTextBox.Text
-        Dim tempL As Integer
         ' tempS drops printable ASCII other than digits and ".", which is what the checks below
         ' list, so a single rejected character clears the box.
-        If Len(tempS) > 0 Then
-            tempL = Len(totalTextBox.Text)
-            tempL = tempL - 1
-            tempS = System.Text.RegularExpressions.Regex.Replace(totalTextBox.Text, "[!-~-[0-9.]]", "")
-        End If
+        Dim tempS = System.Text.RegularExpressions.Regex.Replace(totalTextBox.Text, rejected, "")
 
         ' InStr returns the 1-based position of the match or 0, and a non-zero result counts as
         ' True. Assigning Text raises TextChanged again before the remaining checks here run. The
@@ -674,13 +673,7 @@ Public Class scnds
     ''' format is written.
     ''' </summary>
     Private Sub hoursTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hoursTextBox.TextChanged
-        Dim tempS = hoursTextBox.Text
-        Dim tempL As Integer
-        If Len(tempS) > 0 Then
-            tempL = Len(hoursTextBox.Text)
-            tempL = tempL - 1
-            tempS = System.Text.RegularExpressions.Regex.Replace(hoursTextBox.Text, "[!-~-[0-9.]]", "")
-        End If
+        Dim tempS = System.Text.RegularExpressions.Regex.Replace(hoursTextBox.Text, rejected, "")
 
         If InStr(1, hoursTextBox.Text, "a") Then
             MsgBox("You entered a invalid character")
@@ -1109,13 +1102,7 @@ Public Class scnds
     ''' seconds, and Done writes "90 mins" as typed.
     ''' </summary>
     Private Sub minstextbox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles minstextbox.TextChanged
-        Dim tempS = minstextbox.Text
-        Dim tempL As Integer
-        If Len(tempS) > 0 Then
-            tempL = Len(minstextbox.Text)
-            tempL = tempL - 1
-            tempS = System.Text.RegularExpressions.Regex.Replace(minstextbox.Text, "[!-~-[0-9.]]", "")
-        End If
+        Dim tempS = System.Text.RegularExpressions.Regex.Replace(minstextbox.Text, rejected, "")
 
         If InStr(1, minstextbox.Text, "a") Then
             MsgBox("You entered a invalid character")
@@ -1549,13 +1536,7 @@ Public Class scnds
     ''' seconds.
     ''' </summary>
     Private Sub secsTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles secsTextBox.TextChanged
-        Dim tempS = secsTextBox.Text
-        Dim tempL As Integer
-        If Len(tempS) > 0 Then
-            tempL = Len(secsTextBox.Text)
-            tempL = tempL - 1
-            tempS = System.Text.RegularExpressions.Regex.Replace(secsTextBox.Text, "[!-~-[0-9.]]", "")
-        End If
+        Dim tempS = System.Text.RegularExpressions.Regex.Replace(secsTextBox.Text, rejected, "")
 
         If InStr(1, secsTextBox.Text, "a") Then
             MsgBox("You entered a invalid character")
