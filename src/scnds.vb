@@ -62,11 +62,9 @@ Public Class scnds
 
         'adding to hrs mins secs perfect like to 60 min listbox
         If hoursTextBox.Text <> "" And minstextbox.Text = "" And secsTextBox.Text = "" Then
-            ' The seven blocks cover every combination of filled and empty boxes except all three
-            ' empty. Their conditions exclude each other, so at most one entry is added per click.
-            ' When all three are empty, e.g. a total typed straight into totalTextBox,
-            ' hrsminsecsListBox gets no entry while secsListBox and dechrsListBox do. Hours alone
-            ' are written with no space, as "2hrs".
+            ' The eight blocks cover every combination of filled and empty boxes. Their conditions
+            ' exclude each other, so exactly one entry is added per click. Hours alone are written
+            ' with no space, as "2hrs".
             Form1.hrsminsecsListBox.Items.Add((hoursTextBox.Text & "hrs"))
 
             'saving to hrs mins secs perfect like to 60 min listbox
@@ -119,6 +117,15 @@ Public Class scnds
         ' Seconds alone, e.g. "40 secs".
         If hoursTextBox.Text = "" And minstextbox.Text = "" And secsTextBox.Text <> "" Then
             Form1.hrsminsecsListBox.Items.Add((secsTextBox.Text & " secs"))
+
+            'saving to hrs mins secs perfect like to 60 min listbox
+            Form1.savhrminsec()
+        End If
+
+        ' All three empty, e.g. a total typed straight into totalTextBox: the total as seconds
+        ' alone, e.g. "213 secs".
+        If hoursTextBox.Text = "" And minstextbox.Text = "" And secsTextBox.Text = "" Then
+            Form1.hrsminsecsListBox.Items.Add((totalTextBox.Text & " secs"))
 
             'saving to hrs mins secs perfect like to 60 min listbox
             Form1.savhrminsec()

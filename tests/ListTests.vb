@@ -103,7 +103,17 @@ Public Class ListTests
         adder.linkadButton.PerformClick()
         server.Stop()
         Assert.Equal({First(1), Second(1), ""}, Lines("Descs.txt"))
-        Assert.True(Only(Of scnds)().Visible)
+
+        ' A length typed only into Total Seconds goes into every column as seconds alone
+        Dim lengths = Only(Of scnds)()
+        lengths.totalTextBox.Text = "213"
+        lengths.Button1.PerformClick()
+        Assert.Equal({"3", site & "youtube/watch?v=kanji", "", "213 secs", "3.55 mins", "213"}, Columns(main).Select(Function(c) CStr(c.Items(2))))
+        Assert.All(Columns(main), Sub(c) Assert.Equal(2, c.SelectedIndex))
+        Assert.Equal({"3 secs", "4 secs", "213 secs"}, Lines("hrmnsec.txt"))
+        Assert.Equal({"0.05 mins", "0.07 mins", "3.55 mins"}, Lines("Time.txt"))
+        Assert.Equal({"3", "4", "213"}, Lines("Secs.txt"))
+        Assert.Equal({First(0), Second(0), site & "youtube/watch?v=kanji"}, Lines("Links.txt"))
     End Sub
 
     <Fact>
