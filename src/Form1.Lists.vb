@@ -471,7 +471,7 @@ Partial Public Class Form1
             MsgBox("Play all checkbox must be unchecked to continue.")
             Exit Sub
         End If
-        Dim porcs() As Process = Process.GetProcesses()
+        Dim porcs() As Process = Process.GetProcessesByName("firefox")
 
         Dim pvw As Process
 
