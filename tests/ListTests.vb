@@ -106,6 +106,7 @@ Public Class ListTests
 
         ' A length typed only into Total Seconds goes into every column as seconds alone
         Dim lengths = Only(Of scnds)()
+        Assert.True(lengths.Visible)
         lengths.totalTextBox.Text = "213"
         lengths.Button1.PerformClick()
         Assert.Equal({"3", site & "youtube/watch?v=kanji", "", "213 secs", "3.55 mins", "213"}, Columns(main).Select(Function(c) CStr(c.Items(2))))
